@@ -1,0 +1,34 @@
+''' <summary>
+''' The values the calculation units share while a design runs. The caller fills SysSoluteList and
+''' opens LogFile (FileOpen) before any calculation.
+''' </summary>
+Public Module Globals
+    Public SysSoluteList As New colComponents
+    Public bReadOnly As Boolean
+    Public LogFile As Integer
+    Public nCurrentIteration As Short
+    Public bDesignHosed As Boolean
+    Public EH As New ErrorHandler
+    Public lElementCnt As Long
+    Public sCurrentStage As String = ""
+    Public nCurrentElement As Integer
+    Public bPermeateSplit As Boolean
+    Public nElementWhichSplitOccurs As Integer
+    Public dElementSplitPercent As Double
+    Public dOriginalPathLength As Double
+    Public dOriginalEffSurfaceArea As Double
+    Public bModifyP1S1 As Boolean
+    Public bModifyP1S2 As Boolean
+    Public dCurrentP1S1PermFlow As Double
+    Public bUse61Constants As Boolean
+    Public bHysteresisON As Boolean
+    Public nRunNumber As Short
+    Public colAvals As New Collection
+End Module
+
+''' <summary>
+''' Gathers the messages of a run: exceptions caught by the units and the convergence summary.
+''' </summary>
+Public Class ErrorHandler
+    Public colMsg As New Collection
+End Class
