@@ -383,6 +383,7 @@ namespace PTable
 			this.mfalink.Text = "Sample Works Ltd.";
 			this.ToolTip1.SetToolTip(this.mfalink, "Visit our website");
 			this.mfalink.UseVisualStyleBackColor = false;
+			this.mfalink.Click += new System.EventHandler(this.mfalink_Click);
 			//
 			//Button1
 			//
@@ -527,6 +528,7 @@ namespace PTable
 			this.Command6.TabIndex = 139;
 			this.Command6.Text = "Cs";
 			this.Command6.UseVisualStyleBackColor = false;
+			this.Command6.Click += new System.EventHandler(this.Command6_Click);
 			//
 			//Command7
 			//
@@ -542,6 +544,7 @@ namespace PTable
 			this.Command7.TabIndex = 138;
 			this.Command7.Text = "Fr";
 			this.Command7.UseVisualStyleBackColor = false;
+			this.Command7.Click += new System.EventHandler(this.Command7_Click);
 			//
 			//Command8
 			//
@@ -557,6 +560,7 @@ namespace PTable
 			this.Command8.TabIndex = 137;
 			this.Command8.Text = "Be";
 			this.Command8.UseVisualStyleBackColor = false;
+			this.Command8.Click += new System.EventHandler(this.Command8_Click);
 			//
 			//Command9
 			//
@@ -572,6 +576,7 @@ namespace PTable
 			this.Command9.TabIndex = 136;
 			this.Command9.Text = "Mg";
 			this.Command9.UseVisualStyleBackColor = false;
+			this.Command9.Click += new System.EventHandler(this.Command9_Click);
 			//
 			//Command10
 			//
@@ -1322,6 +1327,7 @@ namespace PTable
 			this.Command59.TabIndex = 86;
 			this.Command59.Text = "Si";
 			this.Command59.UseVisualStyleBackColor = false;
+			this.Command59.Click += new System.EventHandler(this.Command59_Click);
 			//
 			//Command60
 			//
@@ -1337,6 +1343,7 @@ namespace PTable
 			this.Command60.TabIndex = 85;
 			this.Command60.Text = "Ge";
 			this.Command60.UseVisualStyleBackColor = false;
+			this.Command60.Click += new System.EventHandler(this.Command60_Click);
 			//
 			//Command61
 			//
@@ -1352,6 +1359,7 @@ namespace PTable
 			this.Command61.TabIndex = 84;
 			this.Command61.Text = "Sn";
 			this.Command61.UseVisualStyleBackColor = false;
+			this.Command61.Click += new System.EventHandler(this.Command61_Click);
 			//
 			//Command62
 			//
@@ -1367,6 +1375,7 @@ namespace PTable
 			this.Command62.TabIndex = 83;
 			this.Command62.Text = "Pb";
 			this.Command62.UseVisualStyleBackColor = false;
+			this.Command62.Click += new System.EventHandler(this.Command62_Click);
 			//
 			//Command63
 			//
@@ -1382,6 +1391,7 @@ namespace PTable
 			this.Command63.TabIndex = 82;
 			this.Command63.Text = "Uuq";
 			this.Command63.UseVisualStyleBackColor = false;
+			this.Command63.Click += new System.EventHandler(this.Command63_Click);
 			//
 			//Command64
 			//
@@ -1397,6 +1407,7 @@ namespace PTable
 			this.Command64.TabIndex = 81;
 			this.Command64.Text = "N";
 			this.Command64.UseVisualStyleBackColor = false;
+			this.Command64.Click += new System.EventHandler(this.Command64_Click);
 			//
 			//Command65
 			//
@@ -1412,6 +1423,7 @@ namespace PTable
 			this.Command65.TabIndex = 80;
 			this.Command65.Text = "P";
 			this.Command65.UseVisualStyleBackColor = false;
+			this.Command65.Click += new System.EventHandler(this.Command65_Click);
 			//
 			//Command66
 			//
@@ -1427,6 +1439,7 @@ namespace PTable
 			this.Command66.TabIndex = 79;
 			this.Command66.Text = "As";
 			this.Command66.UseVisualStyleBackColor = false;
+			this.Command66.Click += new System.EventHandler(this.Command66_Click);
 			//
 			//Command67
 			//
@@ -1442,6 +1455,7 @@ namespace PTable
 			this.Command67.TabIndex = 78;
 			this.Command67.Text = "Sb";
 			this.Command67.UseVisualStyleBackColor = false;
+			this.Command67.Click += new System.EventHandler(this.Command67_Click);
 			//
 			//Command68
 			//
@@ -1457,6 +1471,7 @@ namespace PTable
 			this.Command68.TabIndex = 77;
 			this.Command68.Text = "Bi";
 			this.Command68.UseVisualStyleBackColor = false;
+			this.Command68.Click += new System.EventHandler(this.Command68_Click);
 			//
 			//Command69
 			//
@@ -1472,6 +1487,7 @@ namespace PTable
 			this.Command69.TabIndex = 76;
 			this.Command69.Text = "Uup";
 			this.Command69.UseVisualStyleBackColor = false;
+			this.Command69.Click += new System.EventHandler(this.Command69_Click);
 			//
 			//Command70
 			//
@@ -1487,6 +1503,7 @@ namespace PTable
 			this.Command70.TabIndex = 75;
 			this.Command70.Text = "O";
 			this.Command70.UseVisualStyleBackColor = false;
+			this.Command70.Click += new System.EventHandler(this.Command70_Click);
 			//
 			//Command71
 			//
@@ -1502,6 +1519,7 @@ namespace PTable
 			this.Command71.TabIndex = 74;
 			this.Command71.Text = "S";
 			this.Command71.UseVisualStyleBackColor = false;
+			this.Command71.Click += new System.EventHandler(this.Command71_Click);
 			//
 			//Command72
 			//
@@ -1517,6 +1535,7 @@ namespace PTable
 			this.Command72.TabIndex = 73;
 			this.Command72.Text = "Se";
 			this.Command72.UseVisualStyleBackColor = false;
+			this.Command72.Click += new System.EventHandler(this.Command72_Click);
 			//
 			//Command73
 			//
@@ -1532,6 +1551,7 @@ namespace PTable
 			this.Command73.TabIndex = 72;
 			this.Command73.Text = "Te";
 			this.Command73.UseVisualStyleBackColor = false;
+			this.Command73.Click += new System.EventHandler(this.Command73_Click);
 			//
 			//Command74
 			//
@@ -1547,6 +1567,7 @@ namespace PTable
 			this.Command74.TabIndex = 71;
 			this.Command74.Text = "Po";
 			this.Command74.UseVisualStyleBackColor = false;
+			this.Command74.Click += new System.EventHandler(this.Command74_Click);
 			//
 			//Command75
 			//
@@ -1562,6 +1583,7 @@ namespace PTable
 			this.Command75.TabIndex = 70;
 			this.Command75.Text = "Uuh";
 			this.Command75.UseVisualStyleBackColor = false;
+			this.Command75.Click += new System.EventHandler(this.Command75_Click);
 			//
 			//Command76
 			//
@@ -1577,6 +1599,7 @@ namespace PTable
 			this.Command76.TabIndex = 69;
 			this.Command76.Text = "F";
 			this.Command76.UseVisualStyleBackColor = false;
+			this.Command76.Click += new System.EventHandler(this.Command76_Click);
 			//
 			//Command77
 			//
@@ -1592,6 +1615,7 @@ namespace PTable
 			this.Command77.TabIndex = 68;
 			this.Command77.Text = "Cl";
 			this.Command77.UseVisualStyleBackColor = false;
+			this.Command77.Click += new System.EventHandler(this.Command77_Click);
 			//
 			//Command78
 			//
@@ -1607,6 +1631,7 @@ namespace PTable
 			this.Command78.TabIndex = 67;
 			this.Command78.Text = "Br";
 			this.Command78.UseVisualStyleBackColor = false;
+			this.Command78.Click += new System.EventHandler(this.Command78_Click);
 			//
 			//Command79
 			//
@@ -1622,6 +1647,7 @@ namespace PTable
 			this.Command79.TabIndex = 66;
 			this.Command79.Text = "I";
 			this.Command79.UseVisualStyleBackColor = false;
+			this.Command79.Click += new System.EventHandler(this.Command79_Click);
 			//
 			//Command80
 			//
@@ -1637,6 +1663,7 @@ namespace PTable
 			this.Command80.TabIndex = 65;
 			this.Command80.Text = "At";
 			this.Command80.UseVisualStyleBackColor = false;
+			this.Command80.Click += new System.EventHandler(this.Command80_Click);
 			//
 			//Command81
 			//
@@ -1652,6 +1679,7 @@ namespace PTable
 			this.Command81.TabIndex = 64;
 			this.Command81.Text = "Uus";
 			this.Command81.UseVisualStyleBackColor = false;
+			this.Command81.Click += new System.EventHandler(this.Command81_Click);
 			//
 			//Command82
 			//
@@ -1667,6 +1695,7 @@ namespace PTable
 			this.Command82.TabIndex = 63;
 			this.Command82.Text = "He";
 			this.Command82.UseVisualStyleBackColor = false;
+			this.Command82.Click += new System.EventHandler(this.Command82_Click);
 			//
 			//Command83
 			//
@@ -1682,6 +1711,7 @@ namespace PTable
 			this.Command83.TabIndex = 62;
 			this.Command83.Text = "Ne";
 			this.Command83.UseVisualStyleBackColor = false;
+			this.Command83.Click += new System.EventHandler(this.Command83_Click);
 			//
 			//Command84
 			//
@@ -1697,6 +1727,7 @@ namespace PTable
 			this.Command84.TabIndex = 61;
 			this.Command84.Text = "Ar";
 			this.Command84.UseVisualStyleBackColor = false;
+			this.Command84.Click += new System.EventHandler(this.Command84_Click);
 			//
 			//Command85
 			//
@@ -1712,6 +1743,7 @@ namespace PTable
 			this.Command85.TabIndex = 60;
 			this.Command85.Text = "Kr";
 			this.Command85.UseVisualStyleBackColor = false;
+			this.Command85.Click += new System.EventHandler(this.Command85_Click);
 			//
 			//Command86
 			//
@@ -1727,6 +1759,7 @@ namespace PTable
 			this.Command86.TabIndex = 59;
 			this.Command86.Text = "Xe";
 			this.Command86.UseVisualStyleBackColor = false;
+			this.Command86.Click += new System.EventHandler(this.Command86_Click);
 			//
 			//Command87
 			//
@@ -1742,6 +1775,7 @@ namespace PTable
 			this.Command87.TabIndex = 58;
 			this.Command87.Text = "Rn";
 			this.Command87.UseVisualStyleBackColor = false;
+			this.Command87.Click += new System.EventHandler(this.Command87_Click);
 			//
 			//Command88
 			//
@@ -1757,6 +1791,7 @@ namespace PTable
 			this.Command88.TabIndex = 57;
 			this.Command88.Text = "Uuo";
 			this.Command88.UseVisualStyleBackColor = false;
+			this.Command88.Click += new System.EventHandler(this.Command88_Click);
 			//
 			//Command89
 			//
@@ -1772,6 +1807,7 @@ namespace PTable
 			this.Command89.TabIndex = 56;
 			this.Command89.Text = "La";
 			this.Command89.UseVisualStyleBackColor = false;
+			this.Command89.Click += new System.EventHandler(this.Command89_Click);
 			//
 			//Command90
 			//
@@ -1787,6 +1823,7 @@ namespace PTable
 			this.Command90.TabIndex = 55;
 			this.Command90.Text = "Ce";
 			this.Command90.UseVisualStyleBackColor = false;
+			this.Command90.Click += new System.EventHandler(this.Command90_Click);
 			//
 			//Command91
 			//
@@ -1802,6 +1839,7 @@ namespace PTable
 			this.Command91.TabIndex = 54;
 			this.Command91.Text = "Pr";
 			this.Command91.UseVisualStyleBackColor = false;
+			this.Command91.Click += new System.EventHandler(this.Command91_Click);
 			//
 			//Command92
 			//
@@ -1817,6 +1855,7 @@ namespace PTable
 			this.Command92.TabIndex = 53;
 			this.Command92.Text = "Nd";
 			this.Command92.UseVisualStyleBackColor = false;
+			this.Command92.Click += new System.EventHandler(this.Command92_Click);
 			//
 			//Command93
 			//
@@ -1832,6 +1871,7 @@ namespace PTable
 			this.Command93.TabIndex = 52;
 			this.Command93.Text = "Pm";
 			this.Command93.UseVisualStyleBackColor = false;
+			this.Command93.Click += new System.EventHandler(this.Command93_Click);
 			//
 			//Command94
 			//
@@ -1847,6 +1887,7 @@ namespace PTable
 			this.Command94.TabIndex = 51;
 			this.Command94.Text = "Sm";
 			this.Command94.UseVisualStyleBackColor = false;
+			this.Command94.Click += new System.EventHandler(this.Command94_Click);
 			//
 			//Command95
 			//
@@ -1862,6 +1903,7 @@ namespace PTable
 			this.Command95.TabIndex = 50;
 			this.Command95.Text = "Eu";
 			this.Command95.UseVisualStyleBackColor = false;
+			this.Command95.Click += new System.EventHandler(this.Command95_Click);
 			//
 			//Command96
 			//
@@ -1877,6 +1919,7 @@ namespace PTable
 			this.Command96.TabIndex = 49;
 			this.Command96.Text = "Gd";
 			this.Command96.UseVisualStyleBackColor = false;
+			this.Command96.Click += new System.EventHandler(this.Command96_Click);
 			//
 			//Command97
 			//
@@ -1892,6 +1935,7 @@ namespace PTable
 			this.Command97.TabIndex = 48;
 			this.Command97.Text = "Tb";
 			this.Command97.UseVisualStyleBackColor = false;
+			this.Command97.Click += new System.EventHandler(this.Command97_Click);
 			//
 			//Command98
 			//
@@ -1907,6 +1951,7 @@ namespace PTable
 			this.Command98.TabIndex = 47;
 			this.Command98.Text = "Dy";
 			this.Command98.UseVisualStyleBackColor = false;
+			this.Command98.Click += new System.EventHandler(this.Command98_Click);
 			//
 			//Command99
 			//
@@ -1922,6 +1967,7 @@ namespace PTable
 			this.Command99.TabIndex = 46;
 			this.Command99.Text = "Ho";
 			this.Command99.UseVisualStyleBackColor = false;
+			this.Command99.Click += new System.EventHandler(this.Command99_Click);
 			//
 			//Command100
 			//
@@ -3107,6 +3153,7 @@ namespace PTable
 			this.RightToLeft = System.Windows.Forms.RightToLeft.No;
 			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen;
 			this.Text = "PTable";
+			this.Load += new System.EventHandler(this.Form1_Load);
 			this.ResumeLayout(false);
 			this.PerformLayout();
 		}

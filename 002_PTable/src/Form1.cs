@@ -7,6 +7,10 @@ namespace PTable
 {
     partial class Form1 : System.Windows.Forms.Form
     {
+        public Form1()
+        {
+            InitializeComponent();
+        }
 
         private void Command59_Click(System.Object eventSender, System.EventArgs eventArgs)
         {
