@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("RosaCalcEngine2"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+aad9b8fde8bab7df4612c5da75b13d175da373a8"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+a89d70fa2b4a70b2d2e2bee9572a4ce631f3bd2a"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("RosaCalcEngine2"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("RosaCalcEngine2"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 
