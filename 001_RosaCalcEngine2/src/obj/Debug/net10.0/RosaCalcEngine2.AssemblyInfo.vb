@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("RosaCalcEngine2"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+a89d70fa2b4a70b2d2e2bee9572a4ce631f3bd2a"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+5d62522a84cff9e3aa3df2620a63c24f72a32741"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("RosaCalcEngine2"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("RosaCalcEngine2"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 
