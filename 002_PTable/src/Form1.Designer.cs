@@ -453,6 +453,7 @@ namespace PTable
 			this.Command1.TabIndex = 144;
 			this.Command1.Text = "H";
 			this.Command1.UseVisualStyleBackColor = false;
+			this.Command1.Click += new System.EventHandler(this.Command1_Click);
 			//
 			//Command2
 			//
@@ -468,6 +469,7 @@ namespace PTable
 			this.Command2.TabIndex = 143;
 			this.Command2.Text = "Li";
 			this.Command2.UseVisualStyleBackColor = false;
+			this.Command2.Click += new System.EventHandler(this.Command2_Click);
 			//
 			//Command3
 			//
@@ -483,6 +485,7 @@ namespace PTable
 			this.Command3.TabIndex = 142;
 			this.Command3.Text = "Na";
 			this.Command3.UseVisualStyleBackColor = false;
+			this.Command3.Click += new System.EventHandler(this.Command3_Click);
 			//
 			//Command4
 			//
@@ -498,6 +501,7 @@ namespace PTable
 			this.Command4.TabIndex = 141;
 			this.Command4.Text = "K";
 			this.Command4.UseVisualStyleBackColor = false;
+			this.Command4.Click += new System.EventHandler(this.Command4_Click);
 			//
 			//Command5
 			//
@@ -513,6 +517,7 @@ namespace PTable
 			this.Command5.TabIndex = 140;
 			this.Command5.Text = "Rb";
 			this.Command5.UseVisualStyleBackColor = false;
+			this.Command5.Click += new System.EventHandler(this.Command5_Click);
 			//
 			//Command6
 			//
@@ -592,6 +597,7 @@ namespace PTable
 			this.Command10.TabIndex = 135;
 			this.Command10.Text = "Ca";
 			this.Command10.UseVisualStyleBackColor = false;
+			this.Command10.Click += new System.EventHandler(this.Command10_Click);
 			//
 			//Command11
 			//
@@ -607,6 +613,7 @@ namespace PTable
 			this.Command11.TabIndex = 134;
 			this.Command11.Text = "Sr";
 			this.Command11.UseVisualStyleBackColor = false;
+			this.Command11.Click += new System.EventHandler(this.Command11_Click);
 			//
 			//Command12
 			//
@@ -622,6 +629,7 @@ namespace PTable
 			this.Command12.TabIndex = 133;
 			this.Command12.Text = "Ba";
 			this.Command12.UseVisualStyleBackColor = false;
+			this.Command12.Click += new System.EventHandler(this.Command12_Click);
 			//
 			//Command13
 			//
@@ -637,6 +645,7 @@ namespace PTable
 			this.Command13.TabIndex = 132;
 			this.Command13.Text = "Ra";
 			this.Command13.UseVisualStyleBackColor = false;
+			this.Command13.Click += new System.EventHandler(this.Command13_Click);
 			//
 			//Command14
 			//
@@ -652,6 +661,7 @@ namespace PTable
 			this.Command14.TabIndex = 131;
 			this.Command14.Text = "Sc";
 			this.Command14.UseVisualStyleBackColor = false;
+			this.Command14.Click += new System.EventHandler(this.Command14_Click);
 			//
 			//Command15
 			//
@@ -667,6 +677,7 @@ namespace PTable
 			this.Command15.TabIndex = 130;
 			this.Command15.Text = "Ti";
 			this.Command15.UseVisualStyleBackColor = false;
+			this.Command15.Click += new System.EventHandler(this.Command15_Click);
 			//
 			//Command16
 			//
@@ -682,6 +693,7 @@ namespace PTable
 			this.Command16.TabIndex = 129;
 			this.Command16.Text = "V";
 			this.Command16.UseVisualStyleBackColor = false;
+			this.Command16.Click += new System.EventHandler(this.Command16_Click);
 			//
 			//Command17
 			//
@@ -697,6 +709,7 @@ namespace PTable
 			this.Command17.TabIndex = 128;
 			this.Command17.Text = "Cr";
 			this.Command17.UseVisualStyleBackColor = false;
+			this.Command17.Click += new System.EventHandler(this.Command17_Click);
 			//
 			//Command18
 			//
@@ -712,6 +725,7 @@ namespace PTable
 			this.Command18.TabIndex = 127;
 			this.Command18.Text = "Mn";
 			this.Command18.UseVisualStyleBackColor = false;
+			this.Command18.Click += new System.EventHandler(this.Command18_Click);
 			//
 			//Command19
 			//
@@ -727,6 +741,7 @@ namespace PTable
 			this.Command19.TabIndex = 126;
 			this.Command19.Text = "Y";
 			this.Command19.UseVisualStyleBackColor = false;
+			this.Command19.Click += new System.EventHandler(this.Command19_Click);
 			//
 			//Command20
 			//
@@ -742,6 +757,7 @@ namespace PTable
 			this.Command20.TabIndex = 125;
 			this.Command20.Text = "Zr";
 			this.Command20.UseVisualStyleBackColor = false;
+			this.Command20.Click += new System.EventHandler(this.Command20_Click);
 			//
 			//Command21
 			//
@@ -757,6 +773,7 @@ namespace PTable
 			this.Command21.TabIndex = 124;
 			this.Command21.Text = "Nb";
 			this.Command21.UseVisualStyleBackColor = false;
+			this.Command21.Click += new System.EventHandler(this.Command21_Click);
 			//
 			//Command22
 			//
@@ -772,6 +789,7 @@ namespace PTable
 			this.Command22.TabIndex = 123;
 			this.Command22.Text = "Mo";
 			this.Command22.UseVisualStyleBackColor = false;
+			this.Command22.Click += new System.EventHandler(this.Command22_Click);
 			//
 			//Command23
 			//
@@ -787,6 +805,7 @@ namespace PTable
 			this.Command23.TabIndex = 122;
 			this.Command23.Text = "Tc";
 			this.Command23.UseVisualStyleBackColor = false;
+			this.Command23.Click += new System.EventHandler(this.Command23_Click);
 			//
 			//Command24
 			//
@@ -802,6 +821,7 @@ namespace PTable
 			this.Command24.TabIndex = 121;
 			this.Command24.Text = "Hf";
 			this.Command24.UseVisualStyleBackColor = false;
+			this.Command24.Click += new System.EventHandler(this.Command24_Click);
 			//
 			//Command25
 			//
@@ -817,6 +837,7 @@ namespace PTable
 			this.Command25.TabIndex = 120;
 			this.Command25.Text = "Ta";
 			this.Command25.UseVisualStyleBackColor = false;
+			this.Command25.Click += new System.EventHandler(this.Command25_Click);
 			//
 			//Command26
 			//
@@ -832,6 +853,7 @@ namespace PTable
 			this.Command26.TabIndex = 119;
 			this.Command26.Text = "W";
 			this.Command26.UseVisualStyleBackColor = false;
+			this.Command26.Click += new System.EventHandler(this.Command26_Click);
 			//
 			//Command27
 			//
@@ -847,6 +869,7 @@ namespace PTable
 			this.Command27.TabIndex = 118;
 			this.Command27.Text = "Re";
 			this.Command27.UseVisualStyleBackColor = false;
+			this.Command27.Click += new System.EventHandler(this.Command27_Click);
 			//
 			//Command28
 			//
@@ -862,6 +885,7 @@ namespace PTable
 			this.Command28.TabIndex = 117;
 			this.Command28.Text = "Rf";
 			this.Command28.UseVisualStyleBackColor = false;
+			this.Command28.Click += new System.EventHandler(this.Command28_Click);
 			//
 			//Command29
 			//
@@ -877,6 +901,7 @@ namespace PTable
 			this.Command29.TabIndex = 116;
 			this.Command29.Text = "Db";
 			this.Command29.UseVisualStyleBackColor = false;
+			this.Command29.Click += new System.EventHandler(this.Command29_Click);
 			//
 			//Command30
 			//
@@ -892,6 +917,7 @@ namespace PTable
 			this.Command30.TabIndex = 115;
 			this.Command30.Text = "Sg";
 			this.Command30.UseVisualStyleBackColor = false;
+			this.Command30.Click += new System.EventHandler(this.Command30_Click);
 			//
 			//Command31
 			//
@@ -907,6 +933,7 @@ namespace PTable
 			this.Command31.TabIndex = 114;
 			this.Command31.Text = "Bh";
 			this.Command31.UseVisualStyleBackColor = false;
+			this.Command31.Click += new System.EventHandler(this.Command31_Click);
 			//
 			//Command32
 			//
@@ -922,6 +949,7 @@ namespace PTable
 			this.Command32.TabIndex = 113;
 			this.Command32.Text = "Fe";
 			this.Command32.UseVisualStyleBackColor = false;
+			this.Command32.Click += new System.EventHandler(this.Command32_Click);
 			//
 			//Command33
 			//
@@ -937,6 +965,7 @@ namespace PTable
 			this.Command33.TabIndex = 112;
 			this.Command33.Text = "Co";
 			this.Command33.UseVisualStyleBackColor = false;
+			this.Command33.Click += new System.EventHandler(this.Command33_Click);
 			//
 			//Command34
 			//
@@ -952,6 +981,7 @@ namespace PTable
 			this.Command34.TabIndex = 111;
 			this.Command34.Text = "Ni";
 			this.Command34.UseVisualStyleBackColor = false;
+			this.Command34.Click += new System.EventHandler(this.Command34_Click);
 			//
 			//Command35
 			//
@@ -967,6 +997,7 @@ namespace PTable
 			this.Command35.TabIndex = 110;
 			this.Command35.Text = "Cu";
 			this.Command35.UseVisualStyleBackColor = false;
+			this.Command35.Click += new System.EventHandler(this.Command35_Click);
 			//
 			//Command36
 			//
@@ -982,6 +1013,7 @@ namespace PTable
 			this.Command36.TabIndex = 109;
 			this.Command36.Text = "Zn";
 			this.Command36.UseVisualStyleBackColor = false;
+			this.Command36.Click += new System.EventHandler(this.Command36_Click);
 			//
 			//Command37
 			//
@@ -997,6 +1029,7 @@ namespace PTable
 			this.Command37.TabIndex = 108;
 			this.Command37.Text = "Ru";
 			this.Command37.UseVisualStyleBackColor = false;
+			this.Command37.Click += new System.EventHandler(this.Command37_Click);
 			//
 			//Command38
 			//
@@ -1012,6 +1045,7 @@ namespace PTable
 			this.Command38.TabIndex = 107;
 			this.Command38.Text = "Rh";
 			this.Command38.UseVisualStyleBackColor = false;
+			this.Command38.Click += new System.EventHandler(this.Command38_Click);
 			//
 			//Command39
 			//
@@ -1027,6 +1061,7 @@ namespace PTable
 			this.Command39.TabIndex = 106;
 			this.Command39.Text = "Pd";
 			this.Command39.UseVisualStyleBackColor = false;
+			this.Command39.Click += new System.EventHandler(this.Command39_Click);
 			//
 			//Command40
 			//
@@ -1042,6 +1077,7 @@ namespace PTable
 			this.Command40.TabIndex = 105;
 			this.Command40.Text = "Ag";
 			this.Command40.UseVisualStyleBackColor = false;
+			this.Command40.Click += new System.EventHandler(this.Command40_Click);
 			//
 			//Command41
 			//
@@ -1057,6 +1093,7 @@ namespace PTable
 			this.Command41.TabIndex = 104;
 			this.Command41.Text = "Cd";
 			this.Command41.UseVisualStyleBackColor = false;
+			this.Command41.Click += new System.EventHandler(this.Command41_Click);
 			//
 			//Command42
 			//
@@ -1072,6 +1109,7 @@ namespace PTable
 			this.Command42.TabIndex = 103;
 			this.Command42.Text = "Os";
 			this.Command42.UseVisualStyleBackColor = false;
+			this.Command42.Click += new System.EventHandler(this.Command42_Click);
 			//
 			//Command43
 			//
@@ -1087,6 +1125,7 @@ namespace PTable
 			this.Command43.TabIndex = 102;
 			this.Command43.Text = "Ir";
 			this.Command43.UseVisualStyleBackColor = false;
+			this.Command43.Click += new System.EventHandler(this.Command43_Click);
 			//
 			//Command44
 			//
@@ -1102,6 +1141,7 @@ namespace PTable
 			this.Command44.TabIndex = 101;
 			this.Command44.Text = "Pt";
 			this.Command44.UseVisualStyleBackColor = false;
+			this.Command44.Click += new System.EventHandler(this.Command44_Click);
 			//
 			//Command45
 			//
@@ -1117,6 +1157,7 @@ namespace PTable
 			this.Command45.TabIndex = 100;
 			this.Command45.Text = "Au";
 			this.Command45.UseVisualStyleBackColor = false;
+			this.Command45.Click += new System.EventHandler(this.Command45_Click);
 			//
 			//Command46
 			//
@@ -1132,6 +1173,7 @@ namespace PTable
 			this.Command46.TabIndex = 99;
 			this.Command46.Text = "Hg";
 			this.Command46.UseVisualStyleBackColor = false;
+			this.Command46.Click += new System.EventHandler(this.Command46_Click);
 			//
 			//Command47
 			//
@@ -1147,6 +1189,7 @@ namespace PTable
 			this.Command47.TabIndex = 98;
 			this.Command47.Text = "Hs";
 			this.Command47.UseVisualStyleBackColor = false;
+			this.Command47.Click += new System.EventHandler(this.Command47_Click);
 			//
 			//Command48
 			//
@@ -1162,6 +1205,7 @@ namespace PTable
 			this.Command48.TabIndex = 97;
 			this.Command48.Text = "Mt";
 			this.Command48.UseVisualStyleBackColor = false;
+			this.Command48.Click += new System.EventHandler(this.Command48_Click);
 			//
 			//Command49
 			//
@@ -1177,6 +1221,7 @@ namespace PTable
 			this.Command49.TabIndex = 96;
 			this.Command49.Text = "Ds";
 			this.Command49.UseVisualStyleBackColor = false;
+			this.Command49.Click += new System.EventHandler(this.Command49_Click);
 			//
 			//Command50
 			//
@@ -1192,6 +1237,7 @@ namespace PTable
 			this.Command50.TabIndex = 95;
 			this.Command50.Text = "Uuu";
 			this.Command50.UseVisualStyleBackColor = false;
+			this.Command50.Click += new System.EventHandler(this.Command50_Click);
 			//
 			//Command51
 			//
@@ -1207,6 +1253,7 @@ namespace PTable
 			this.Command51.TabIndex = 94;
 			this.Command51.Text = "Uub";
 			this.Command51.UseVisualStyleBackColor = false;
+			this.Command51.Click += new System.EventHandler(this.Command51_Click);
 			//
 			//Command52
 			//
@@ -1222,6 +1269,7 @@ namespace PTable
 			this.Command52.TabIndex = 93;
 			this.Command52.Text = "B";
 			this.Command52.UseVisualStyleBackColor = false;
+			this.Command52.Click += new System.EventHandler(this.Command52_Click);
 			//
 			//Command53
 			//
@@ -1237,6 +1285,7 @@ namespace PTable
 			this.Command53.TabIndex = 92;
 			this.Command53.Text = "Al";
 			this.Command53.UseVisualStyleBackColor = false;
+			this.Command53.Click += new System.EventHandler(this.Command53_Click);
 			//
 			//Command54
 			//
@@ -1252,6 +1301,7 @@ namespace PTable
 			this.Command54.TabIndex = 91;
 			this.Command54.Text = "Ga";
 			this.Command54.UseVisualStyleBackColor = false;
+			this.Command54.Click += new System.EventHandler(this.Command54_Click);
 			//
 			//Command55
 			//
@@ -1267,6 +1317,7 @@ namespace PTable
 			this.Command55.TabIndex = 90;
 			this.Command55.Text = "In";
 			this.Command55.UseVisualStyleBackColor = false;
+			this.Command55.Click += new System.EventHandler(this.Command55_Click);
 			//
 			//Command56
 			//
@@ -1282,6 +1333,7 @@ namespace PTable
 			this.Command56.TabIndex = 89;
 			this.Command56.Text = "Tl";
 			this.Command56.UseVisualStyleBackColor = false;
+			this.Command56.Click += new System.EventHandler(this.Command56_Click);
 			//
 			//Command57
 			//
@@ -1297,6 +1349,7 @@ namespace PTable
 			this.Command57.TabIndex = 88;
 			this.Command57.Text = "Uut";
 			this.Command57.UseVisualStyleBackColor = false;
+			this.Command57.Click += new System.EventHandler(this.Command57_Click);
 			//
 			//Command58
 			//
@@ -1312,6 +1365,7 @@ namespace PTable
 			this.Command58.TabIndex = 87;
 			this.Command58.Text = "C";
 			this.Command58.UseVisualStyleBackColor = false;
+			this.Command58.Click += new System.EventHandler(this.Command58_Click);
 			//
 			//Command59
 			//
@@ -1983,6 +2037,7 @@ namespace PTable
 			this.Command100.TabIndex = 45;
 			this.Command100.Text = "Er";
 			this.Command100.UseVisualStyleBackColor = false;
+			this.Command100.Click += new System.EventHandler(this.Command100_Click);
 			//
 			//Command101
 			//
@@ -1998,6 +2053,7 @@ namespace PTable
 			this.Command101.TabIndex = 44;
 			this.Command101.Text = "Tm";
 			this.Command101.UseVisualStyleBackColor = false;
+			this.Command101.Click += new System.EventHandler(this.Command101_Click);
 			//
 			//Command102
 			//
@@ -2013,6 +2069,7 @@ namespace PTable
 			this.Command102.TabIndex = 43;
 			this.Command102.Text = "Yb";
 			this.Command102.UseVisualStyleBackColor = false;
+			this.Command102.Click += new System.EventHandler(this.Command102_Click);
 			//
 			//Command103
 			//
@@ -2028,6 +2085,7 @@ namespace PTable
 			this.Command103.TabIndex = 42;
 			this.Command103.Text = "Lu";
 			this.Command103.UseVisualStyleBackColor = false;
+			this.Command103.Click += new System.EventHandler(this.Command103_Click);
 			//
 			//Command104
 			//
@@ -2043,6 +2101,7 @@ namespace PTable
 			this.Command104.TabIndex = 41;
 			this.Command104.Text = "Ac";
 			this.Command104.UseVisualStyleBackColor = false;
+			this.Command104.Click += new System.EventHandler(this.Command104_Click);
 			//
 			//Command105
 			//
@@ -2058,6 +2117,7 @@ namespace PTable
 			this.Command105.TabIndex = 40;
 			this.Command105.Text = "Th";
 			this.Command105.UseVisualStyleBackColor = false;
+			this.Command105.Click += new System.EventHandler(this.Command105_Click);
 			//
 			//Command106
 			//
@@ -2073,6 +2133,7 @@ namespace PTable
 			this.Command106.TabIndex = 39;
 			this.Command106.Text = "Pa";
 			this.Command106.UseVisualStyleBackColor = false;
+			this.Command106.Click += new System.EventHandler(this.Command106_Click);
 			//
 			//Command107
 			//
@@ -2088,6 +2149,7 @@ namespace PTable
 			this.Command107.TabIndex = 38;
 			this.Command107.Text = "U";
 			this.Command107.UseVisualStyleBackColor = false;
+			this.Command107.Click += new System.EventHandler(this.Command107_Click);
 			//
 			//Command108
 			//
@@ -2103,6 +2165,7 @@ namespace PTable
 			this.Command108.TabIndex = 37;
 			this.Command108.Text = "Np";
 			this.Command108.UseVisualStyleBackColor = false;
+			this.Command108.Click += new System.EventHandler(this.Command108_Click);
 			//
 			//Command109
 			//
@@ -2118,6 +2181,7 @@ namespace PTable
 			this.Command109.TabIndex = 36;
 			this.Command109.Text = "Pu";
 			this.Command109.UseVisualStyleBackColor = false;
+			this.Command109.Click += new System.EventHandler(this.Command109_Click);
 			//
 			//Command110
 			//
@@ -2133,6 +2197,7 @@ namespace PTable
 			this.Command110.TabIndex = 35;
 			this.Command110.Text = "Am";
 			this.Command110.UseVisualStyleBackColor = false;
+			this.Command110.Click += new System.EventHandler(this.Command110_Click);
 			//
 			//Command111
 			//
@@ -2148,6 +2213,7 @@ namespace PTable
 			this.Command111.TabIndex = 34;
 			this.Command111.Text = "Cm";
 			this.Command111.UseVisualStyleBackColor = false;
+			this.Command111.Click += new System.EventHandler(this.Command111_Click);
 			//
 			//Command112
 			//
@@ -2163,6 +2229,7 @@ namespace PTable
 			this.Command112.TabIndex = 33;
 			this.Command112.Text = "Bk";
 			this.Command112.UseVisualStyleBackColor = false;
+			this.Command112.Click += new System.EventHandler(this.Command112_Click);
 			//
 			//Command113
 			//
@@ -2178,6 +2245,7 @@ namespace PTable
 			this.Command113.TabIndex = 32;
 			this.Command113.Text = "Cf";
 			this.Command113.UseVisualStyleBackColor = false;
+			this.Command113.Click += new System.EventHandler(this.Command113_Click);
 			//
 			//Command114
 			//
@@ -2193,6 +2261,7 @@ namespace PTable
 			this.Command114.TabIndex = 31;
 			this.Command114.Text = "Es";
 			this.Command114.UseVisualStyleBackColor = false;
+			this.Command114.Click += new System.EventHandler(this.Command114_Click);
 			//
 			//Command115
 			//
@@ -2208,6 +2277,7 @@ namespace PTable
 			this.Command115.TabIndex = 30;
 			this.Command115.Text = "Fm";
 			this.Command115.UseVisualStyleBackColor = false;
+			this.Command115.Click += new System.EventHandler(this.Command115_Click);
 			//
 			//Command116
 			//
@@ -2223,6 +2293,7 @@ namespace PTable
 			this.Command116.TabIndex = 29;
 			this.Command116.Text = "Md";
 			this.Command116.UseVisualStyleBackColor = false;
+			this.Command116.Click += new System.EventHandler(this.Command116_Click);
 			//
 			//Command117
 			//
@@ -2238,6 +2309,7 @@ namespace PTable
 			this.Command117.TabIndex = 28;
 			this.Command117.Text = "No";
 			this.Command117.UseVisualStyleBackColor = false;
+			this.Command117.Click += new System.EventHandler(this.Command117_Click);
 			//
 			//Command118
 			//
@@ -2253,6 +2325,7 @@ namespace PTable
 			this.Command118.TabIndex = 27;
 			this.Command118.Text = "Lr";
 			this.Command118.UseVisualStyleBackColor = false;
+			this.Command118.Click += new System.EventHandler(this.Command118_Click);
 			//
 			//Label4
 			//

@@ -807,6 +807,1247 @@ namespace PTable
             Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
         }
 
+        private void Command1_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //H
+            lblelement.Text = "H";
+            lblnum.Text = "1";
+            lblname.Text = "Hydrogen";
+            lblAtomic.Text = "1.00794";
+            lblOxidation.Text = "+1,-1";
+            lblMelting.Text = "-259.14";
+            lblBoiling.Text = "-252.87";
+            lblDensity.Text = "0.0899";
+            lblElectro.Text = "2.1";
+            lblrad.Text = "0.32";
+            lblkind.Text = "GAS";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command2_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Li
+            lblelement.Text = "Li";
+            lblnum.Text = "3";
+            lblname.Text = "Lithium";
+            lblAtomic.Text = "6.941";
+            lblOxidation.Text = "+1";
+            lblMelting.Text = "180.54";
+            lblBoiling.Text = "1342";
+            lblDensity.Text = "0.534";
+            lblElectro.Text = "1.0";
+            lblrad.Text = "1.23";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command3_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Na
+            lblelement.Text = "Na";
+            lblnum.Text = "11";
+            lblname.Text = "Sodium";
+            lblAtomic.Text = "22.98977";
+            lblOxidation.Text = "+1";
+            lblMelting.Text = "97.81";
+            lblBoiling.Text = "882.9";
+            lblDensity.Text = "0.97";
+            lblElectro.Text = "0.9";
+            lblrad.Text = "1.54";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command4_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //K
+            lblelement.Text = "K";
+            lblnum.Text = "19";
+            lblname.Text = "Potassium";
+            lblAtomic.Text = "39.0983";
+            lblOxidation.Text = "+1";
+            lblMelting.Text = "63.65";
+            lblBoiling.Text = "774";
+            lblDensity.Text = "0.86";
+            lblElectro.Text = "0.8";
+            lblrad.Text = "2.03";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command5_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Rb
+            lblelement.Text = "Rb";
+            lblnum.Text = "37";
+            lblname.Text = "Rubidium";
+            lblAtomic.Text = "85.4678";
+            lblOxidation.Text = "+1";
+            lblMelting.Text = "38.89";
+            lblBoiling.Text = "688";
+            lblDensity.Text = "1.53";
+            lblElectro.Text = "0.8";
+            lblrad.Text = "2.16";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command10_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Ca
+            lblelement.Text = "Ca";
+            lblnum.Text = "20";
+            lblname.Text = "Calcium";
+            lblAtomic.Text = "40.078";
+            lblOxidation.Text = "+2";
+            lblMelting.Text = "839";
+            lblBoiling.Text = "1484";
+            lblDensity.Text = "1.55";
+            lblElectro.Text = "1.0";
+            lblrad.Text = "1.74";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command11_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Sr
+            lblelement.Text = "Sr";
+            lblnum.Text = "38";
+            lblname.Text = "Strontium";
+            lblAtomic.Text = "87.62";
+            lblOxidation.Text = "+2";
+            lblMelting.Text = "769";
+            lblBoiling.Text = "1384";
+            lblDensity.Text = "2.54";
+            lblElectro.Text = "1.0";
+            lblrad.Text = "1.91";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command12_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Ba
+            lblelement.Text = "Ba";
+            lblnum.Text = "56";
+            lblname.Text = "Barium";
+            lblAtomic.Text = "137.327";
+            lblOxidation.Text = "+2";
+            lblMelting.Text = "725";
+            lblBoiling.Text = "1640";
+            lblDensity.Text = "3.5";
+            lblElectro.Text = "0.9";
+            lblrad.Text = "1.98";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command13_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Ra
+            lblelement.Text = "Ra";
+            lblnum.Text = "88";
+            lblname.Text = "Radium";
+            lblAtomic.Text = "(226)";
+            lblOxidation.Text = "+2";
+            lblMelting.Text = "700";
+            lblBoiling.Text = "1737";
+            lblDensity.Text = "5";
+            lblElectro.Text = "0.9";
+            lblrad.Text = "-";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command14_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Sc
+            lblelement.Text = "Sc";
+            lblnum.Text = "21";
+            lblname.Text = "Scandium";
+            lblAtomic.Text = "44.95591";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "1541";
+            lblBoiling.Text = "2831";
+            lblDensity.Text = "2.99";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "1.44";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command15_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Ti
+            lblelement.Text = "Ti";
+            lblnum.Text = "22";
+            lblname.Text = "Titanium";
+            lblAtomic.Text = "47.88";
+            lblOxidation.Text = "+2,3,4";
+            lblMelting.Text = "1660";
+            lblBoiling.Text = "3287";
+            lblDensity.Text = "4.54";
+            lblElectro.Text = "1.5";
+            lblrad.Text = "1.32";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command16_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //V
+            lblelement.Text = "V";
+            lblnum.Text = "23";
+            lblname.Text = "Vanadium";
+            lblAtomic.Text = "50.9415";
+            lblOxidation.Text = "+2,3,4,5";
+            lblMelting.Text = "1890";
+            lblBoiling.Text = "3380";
+            lblDensity.Text = "6.11";
+            lblElectro.Text = "1.6";
+            lblrad.Text = "1.22";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command17_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Cr
+            lblelement.Text = "Cr";
+            lblnum.Text = "24";
+            lblname.Text = "Chromium";
+            lblAtomic.Text = "51.9961";
+            lblOxidation.Text = "+2,3,6";
+            lblMelting.Text = "1857";
+            lblBoiling.Text = "2672";
+            lblDensity.Text = "7.19";
+            lblElectro.Text = "1.6";
+            lblrad.Text = "1.18";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command18_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Mn
+            lblelement.Text = "Mn";
+            lblnum.Text = "25";
+            lblname.Text = "Manganese";
+            lblAtomic.Text = "54.9380";
+            lblOxidation.Text = "+2,3,4,7";
+            lblMelting.Text = "1244";
+            lblBoiling.Text = "1962";
+            lblDensity.Text = "7.43";
+            lblElectro.Text = "1.5";
+            lblrad.Text = "1.17";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command19_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Y
+            lblelement.Text = "Y";
+            lblnum.Text = "39";
+            lblname.Text = "Yttrium";
+            lblAtomic.Text = "88.90585";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "1522";
+            lblBoiling.Text = "3338";
+            lblDensity.Text = "4.47";
+            lblElectro.Text = "1.2";
+            lblrad.Text = "1.62";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command20_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Zr
+            lblelement.Text = "Zr";
+            lblnum.Text = "40";
+            lblname.Text = "Zirconium";
+            lblAtomic.Text = "91.224";
+            lblOxidation.Text = "+4";
+            lblMelting.Text = "1852";
+            lblBoiling.Text = "4377";
+            lblDensity.Text = "6.51";
+            lblElectro.Text = "1.4";
+            lblrad.Text = "1.45";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command21_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Nb
+            lblelement.Text = "Nb";
+            lblnum.Text = "41";
+            lblname.Text = "Niobium";
+            lblAtomic.Text = "92.90638";
+            lblOxidation.Text = "+3,5";
+            lblMelting.Text = "2468";
+            lblBoiling.Text = "4742";
+            lblDensity.Text = "8.57";
+            lblElectro.Text = "1.6";
+            lblrad.Text = "1.34";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command22_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Mo
+            lblelement.Text = "Mo";
+            lblnum.Text = "42";
+            lblname.Text = "Molybdenum";
+            lblAtomic.Text = "95.94";
+            lblOxidation.Text = "+2,3,4,5,6";
+            lblMelting.Text = "2617";
+            lblBoiling.Text = "4612";
+            lblDensity.Text = "10.2";
+            lblElectro.Text = "1.8";
+            lblrad.Text = "1.30";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command23_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Tc
+            lblelement.Text = "Tc";
+            lblnum.Text = "43";
+            lblname.Text = "Technetium";
+            lblAtomic.Text = "(98)";
+            lblOxidation.Text = "+4,6,7";
+            lblMelting.Text = "2172";
+            lblBoiling.Text = "4877";
+            lblDensity.Text = "11.5";
+            lblElectro.Text = "1.9";
+            lblrad.Text = "1.27";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command24_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Hf
+            lblelement.Text = "Hf";
+            lblnum.Text = "72";
+            lblname.Text = "Hafnium";
+            lblAtomic.Text = "178.49";
+            lblOxidation.Text = "+4";
+            lblMelting.Text = "2227";
+            lblBoiling.Text = "4602";
+            lblDensity.Text = "13.31";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "1.44";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command25_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Ta
+            lblelement.Text = "Ta";
+            lblnum.Text = "73";
+            lblname.Text = "Tantalum";
+            lblAtomic.Text = "180.9479";
+            lblOxidation.Text = "+5";
+            lblMelting.Text = "2996";
+            lblBoiling.Text = "5425";
+            lblDensity.Text = "16.65";
+            lblElectro.Text = "1.5";
+            lblrad.Text = "1.34";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command26_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //W
+            lblelement.Text = "W";
+            lblnum.Text = "74";
+            lblname.Text = "Tungsten";
+            lblAtomic.Text = "183.85";
+            lblOxidation.Text = "+2,3,4,5,6";
+            lblMelting.Text = "3410";
+            lblBoiling.Text = "5660";
+            lblDensity.Text = "19.3";
+            lblElectro.Text = "1.7";
+            lblrad.Text = "1.30";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command27_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Re
+            lblelement.Text = "Re";
+            lblnum.Text = "75";
+            lblname.Text = "Rhenium";
+            lblAtomic.Text = "186.207";
+            lblOxidation.Text = "+4,6,7";
+            lblMelting.Text = "3180";
+            lblBoiling.Text = "5627";
+            lblDensity.Text = "21.0";
+            lblElectro.Text = "1.9";
+            lblrad.Text = "1.28";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command28_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Rf
+            lblelement.Text = "Rf";
+            lblnum.Text = "104";
+            lblname.Text = "Rutherfordium";
+            lblAtomic.Text = "(267)";
+            lblOxidation.Text = "-";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "-";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command29_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Db
+            lblelement.Text = "Db";
+            lblnum.Text = "105";
+            lblname.Text = "Dubnium";
+            lblAtomic.Text = "(268)";
+            lblOxidation.Text = "-";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "-";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command30_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Sg
+            lblelement.Text = "Sg";
+            lblnum.Text = "106";
+            lblname.Text = "Seaborgium";
+            lblAtomic.Text = "(271)";
+            lblOxidation.Text = "-";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "-";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command31_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Bh
+            lblelement.Text = "Bh";
+            lblnum.Text = "107";
+            lblname.Text = "Bohrium";
+            lblAtomic.Text = "(272)";
+            lblOxidation.Text = "-";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "-";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command32_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Fe
+            lblelement.Text = "Fe";
+            lblnum.Text = "26";
+            lblname.Text = "Iron";
+            lblAtomic.Text = "55.847";
+            lblOxidation.Text = "+2,3";
+            lblMelting.Text = "1535";
+            lblBoiling.Text = "2750";
+            lblDensity.Text = "7.87";
+            lblElectro.Text = "1.8";
+            lblrad.Text = "1.17";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command33_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Co
+            lblelement.Text = "Co";
+            lblnum.Text = "27";
+            lblname.Text = "Cobalt";
+            lblAtomic.Text = "58.93320";
+            lblOxidation.Text = "+2,3";
+            lblMelting.Text = "1495";
+            lblBoiling.Text = "2870";
+            lblDensity.Text = "8.9";
+            lblElectro.Text = "1.8";
+            lblrad.Text = "1.16";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command34_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Ni
+            lblelement.Text = "Ni";
+            lblnum.Text = "28";
+            lblname.Text = "Nickel";
+            lblAtomic.Text = "58.69";
+            lblOxidation.Text = "+2,3";
+            lblMelting.Text = "1453";
+            lblBoiling.Text = "2732";
+            lblDensity.Text = "8.90";
+            lblElectro.Text = "1.8";
+            lblrad.Text = "1.15";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command35_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Cu
+            lblelement.Text = "Cu";
+            lblnum.Text = "29";
+            lblname.Text = "Copper";
+            lblAtomic.Text = "63.546";
+            lblOxidation.Text = "+1,2";
+            lblMelting.Text = "1083.4";
+            lblBoiling.Text = "2567";
+            lblDensity.Text = "8.96";
+            lblElectro.Text = "1.9";
+            lblrad.Text = "1.17";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command36_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Zn
+            lblelement.Text = "Zn";
+            lblnum.Text = "30";
+            lblname.Text = "Zinc";
+            lblAtomic.Text = "65.39";
+            lblOxidation.Text = "+2";
+            lblMelting.Text = "419.58";
+            lblBoiling.Text = "907";
+            lblDensity.Text = "7.13";
+            lblElectro.Text = "1.6";
+            lblrad.Text = "1.25";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command37_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Ru
+            lblelement.Text = "Ru";
+            lblnum.Text = "44";
+            lblname.Text = "Ruthenium";
+            lblAtomic.Text = "101.07";
+            lblOxidation.Text = "+2,3,4,6,8";
+            lblMelting.Text = "2310";
+            lblBoiling.Text = "3900";
+            lblDensity.Text = "12.2";
+            lblElectro.Text = "2.2";
+            lblrad.Text = "1.25";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command38_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Rh
+            lblelement.Text = "Rh";
+            lblnum.Text = "45";
+            lblname.Text = "Rhodium";
+            lblAtomic.Text = "102.9055";
+            lblOxidation.Text = "+2,3,4";
+            lblMelting.Text = "1966";
+            lblBoiling.Text = "3727";
+            lblDensity.Text = "12.4";
+            lblElectro.Text = "2.2";
+            lblrad.Text = "1.25";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command39_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Pd
+            lblelement.Text = "Pd";
+            lblnum.Text = "46";
+            lblname.Text = "Palladium";
+            lblAtomic.Text = "106.42";
+            lblOxidation.Text = "+2,4";
+            lblMelting.Text = "1552";
+            lblBoiling.Text = "3140";
+            lblDensity.Text = "12.0";
+            lblElectro.Text = "2.2";
+            lblrad.Text = "1.28";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command40_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Ag
+            lblelement.Text = "Ag";
+            lblnum.Text = "47";
+            lblname.Text = "Silver";
+            lblAtomic.Text = "107.8682";
+            lblOxidation.Text = "+1";
+            lblMelting.Text = "961.93";
+            lblBoiling.Text = "2212";
+            lblDensity.Text = "10.5";
+            lblElectro.Text = "1.9";
+            lblrad.Text = "1.34";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command41_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Cd
+            lblelement.Text = "Cd";
+            lblnum.Text = "48";
+            lblname.Text = "Cadmium";
+            lblAtomic.Text = "112.411";
+            lblOxidation.Text = "+2";
+            lblMelting.Text = "320.9";
+            lblBoiling.Text = "765";
+            lblDensity.Text = "8.65";
+            lblElectro.Text = "1.7";
+            lblrad.Text = "1.48";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command42_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Os
+            lblelement.Text = "Os";
+            lblnum.Text = "76";
+            lblname.Text = "Osmium";
+            lblAtomic.Text = "190.2";
+            lblOxidation.Text = "+2,3,4,6,8";
+            lblMelting.Text = "3045";
+            lblBoiling.Text = "5027";
+            lblDensity.Text = "22.6";
+            lblElectro.Text = "2.2";
+            lblrad.Text = "1.26";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command43_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Ir
+            lblelement.Text = "Ir";
+            lblnum.Text = "77";
+            lblname.Text = "Iridium";
+            lblAtomic.Text = "192.22";
+            lblOxidation.Text = "+2,3,4,6";
+            lblMelting.Text = "2410";
+            lblBoiling.Text = "4130";
+            lblDensity.Text = "22.5";
+            lblElectro.Text = "2.2";
+            lblrad.Text = "1.27";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command44_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Pt
+            lblelement.Text = "Pt";
+            lblnum.Text = "78";
+            lblname.Text = "Platinum";
+            lblAtomic.Text = "195.08";
+            lblOxidation.Text = "+2,4";
+            lblMelting.Text = "1772";
+            lblBoiling.Text = "3827";
+            lblDensity.Text = "21.45";
+            lblElectro.Text = "2.2";
+            lblrad.Text = "1.30";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command45_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Au
+            lblelement.Text = "Au";
+            lblnum.Text = "79";
+            lblname.Text = "Gold";
+            lblAtomic.Text = "196.9665";
+            lblOxidation.Text = "+1,3";
+            lblMelting.Text = "1064.43";
+            lblBoiling.Text = "2807";
+            lblDensity.Text = "19.3";
+            lblElectro.Text = "2.4";
+            lblrad.Text = "1.34";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command46_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Hg
+            lblelement.Text = "Hg";
+            lblnum.Text = "80";
+            lblname.Text = "Mercury";
+            lblAtomic.Text = "200.59";
+            lblOxidation.Text = "+1,2";
+            lblMelting.Text = "-38.87";
+            lblBoiling.Text = "356.58";
+            lblDensity.Text = "13.55";
+            lblElectro.Text = "1.9";
+            lblrad.Text = "1.49";
+            lblkind.Text = "LIQUID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command47_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Hs
+            lblelement.Text = "Hs";
+            lblnum.Text = "108";
+            lblname.Text = "Hassium";
+            lblAtomic.Text = "(270)";
+            lblOxidation.Text = "-";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "-";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command48_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Mt
+            lblelement.Text = "Mt";
+            lblnum.Text = "109";
+            lblname.Text = "Meitnerium";
+            lblAtomic.Text = "(276)";
+            lblOxidation.Text = "-";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "-";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command49_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Ds
+            lblelement.Text = "Ds";
+            lblnum.Text = "110";
+            lblname.Text = "Darmstadtium";
+            lblAtomic.Text = "(281)";
+            lblOxidation.Text = "-";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "-";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command50_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Uuu
+            lblelement.Text = "Uuu";
+            lblnum.Text = "111";
+            lblname.Text = "Unununium";
+            lblAtomic.Text = "(280)";
+            lblOxidation.Text = "-";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "-";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command51_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Uub
+            lblelement.Text = "Uub";
+            lblnum.Text = "112";
+            lblname.Text = "Ununbium";
+            lblAtomic.Text = "(285)";
+            lblOxidation.Text = "-";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "-";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command52_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //B
+            lblelement.Text = "B";
+            lblnum.Text = "5";
+            lblname.Text = "Boron";
+            lblAtomic.Text = "10.811";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "2300";
+            lblBoiling.Text = "2550";
+            lblDensity.Text = "2.34";
+            lblElectro.Text = "2.0";
+            lblrad.Text = "0.82";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command53_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Al
+            lblelement.Text = "Al";
+            lblnum.Text = "13";
+            lblname.Text = "Aluminum";
+            lblAtomic.Text = "26.98154";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "660.37";
+            lblBoiling.Text = "2467";
+            lblDensity.Text = "2.70";
+            lblElectro.Text = "1.5";
+            lblrad.Text = "1.18";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command54_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Ga
+            lblelement.Text = "Ga";
+            lblnum.Text = "31";
+            lblname.Text = "Gallium";
+            lblAtomic.Text = "69.723";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "29.78";
+            lblBoiling.Text = "2403";
+            lblDensity.Text = "5.91";
+            lblElectro.Text = "1.6";
+            lblrad.Text = "1.26";
+            lblkind.Text = "LIQUID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command55_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //In
+            lblelement.Text = "In";
+            lblnum.Text = "49";
+            lblname.Text = "Indium";
+            lblAtomic.Text = "114.82";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "156.61";
+            lblBoiling.Text = "2080";
+            lblDensity.Text = "7.31";
+            lblElectro.Text = "1.7";
+            lblrad.Text = "1.44";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command56_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Tl
+            lblelement.Text = "Tl";
+            lblnum.Text = "81";
+            lblname.Text = "Thallium";
+            lblAtomic.Text = "204.3833";
+            lblOxidation.Text = "+1,3";
+            lblMelting.Text = "303.5";
+            lblBoiling.Text = "1457";
+            lblDensity.Text = "11.85";
+            lblElectro.Text = "1.8";
+            lblrad.Text = "1.48";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command57_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Uut
+            lblelement.Text = "Uut";
+            lblnum.Text = "113";
+            lblname.Text = "Ununtrium";
+            lblAtomic.Text = "(284)";
+            lblOxidation.Text = "-";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "-";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command58_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //C
+            lblelement.Text = "C";
+            lblnum.Text = "6";
+            lblname.Text = "Carbon";
+            lblAtomic.Text = "12.011";
+            lblOxidation.Text = "+2,4,-4";
+            lblMelting.Text = "3550";
+            lblBoiling.Text = "4827";
+            lblDensity.Text = "2.26";
+            lblElectro.Text = "2.5";
+            lblrad.Text = "0.77";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command100_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Er
+            lblelement.Text = "Er";
+            lblnum.Text = "68";
+            lblname.Text = "Erbium";
+            lblAtomic.Text = "167.26";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "1522";
+            lblBoiling.Text = "2510";
+            lblDensity.Text = "9.05";
+            lblElectro.Text = "1.2";
+            lblrad.Text = "1.57";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command101_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Tm
+            lblelement.Text = "Tm";
+            lblnum.Text = "69";
+            lblname.Text = "Thulium";
+            lblAtomic.Text = "168.9342";
+            lblOxidation.Text = "+2,3";
+            lblMelting.Text = "1545";
+            lblBoiling.Text = "1727";
+            lblDensity.Text = "9.32";
+            lblElectro.Text = "1.2";
+            lblrad.Text = "1.56";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command102_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Yb
+            lblelement.Text = "Yb";
+            lblnum.Text = "70";
+            lblname.Text = "Ytterbium";
+            lblAtomic.Text = "173.04";
+            lblOxidation.Text = "+2,3";
+            lblMelting.Text = "824";
+            lblBoiling.Text = "1193";
+            lblDensity.Text = "6.97";
+            lblElectro.Text = "1.1";
+            lblrad.Text = "1.70";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command103_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Lu
+            lblelement.Text = "Lu";
+            lblnum.Text = "71";
+            lblname.Text = "Lutetium";
+            lblAtomic.Text = "174.967";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "1656";
+            lblBoiling.Text = "3315";
+            lblDensity.Text = "9.84";
+            lblElectro.Text = "1.2";
+            lblrad.Text = "1.56";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command104_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Ac
+            lblelement.Text = "Ac";
+            lblnum.Text = "89";
+            lblname.Text = "Actinium";
+            lblAtomic.Text = "(227)";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "1050";
+            lblBoiling.Text = "3200";
+            lblDensity.Text = "10.07";
+            lblElectro.Text = "1.1";
+            lblrad.Text = "-";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command105_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Th
+            lblelement.Text = "Th";
+            lblnum.Text = "90";
+            lblname.Text = "Thorium";
+            lblAtomic.Text = "232.0381";
+            lblOxidation.Text = "+4";
+            lblMelting.Text = "1750";
+            lblBoiling.Text = "4790";
+            lblDensity.Text = "11.72";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "1.65";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command106_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Pa
+            lblelement.Text = "Pa";
+            lblnum.Text = "91";
+            lblname.Text = "Protactinium";
+            lblAtomic.Text = "231.0359";
+            lblOxidation.Text = "+4,5";
+            lblMelting.Text = "1600";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "15.37";
+            lblElectro.Text = "1.5";
+            lblrad.Text = "-";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command107_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //U
+            lblelement.Text = "U";
+            lblnum.Text = "92";
+            lblname.Text = "Uranium";
+            lblAtomic.Text = "238.0289";
+            lblOxidation.Text = "+3,4,5,6";
+            lblMelting.Text = "1132.3";
+            lblBoiling.Text = "3818";
+            lblDensity.Text = "18.95";
+            lblElectro.Text = "1.7";
+            lblrad.Text = "1.42";
+            lblkind.Text = "SOLID";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command108_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Np
+            lblelement.Text = "Np";
+            lblnum.Text = "93";
+            lblname.Text = "Neptunium";
+            lblAtomic.Text = "(237)";
+            lblOxidation.Text = "+3,4,5,6";
+            lblMelting.Text = "640";
+            lblBoiling.Text = "3902";
+            lblDensity.Text = "20.25";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command109_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Pu
+            lblelement.Text = "Pu";
+            lblnum.Text = "94";
+            lblname.Text = "Plutonium";
+            lblAtomic.Text = "(244)";
+            lblOxidation.Text = "+3,4,5,6";
+            lblMelting.Text = "639.5";
+            lblBoiling.Text = "3235";
+            lblDensity.Text = "19.84";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command110_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Am
+            lblelement.Text = "Am";
+            lblnum.Text = "95";
+            lblname.Text = "Americium";
+            lblAtomic.Text = "(243)";
+            lblOxidation.Text = "+3,4,5,6";
+            lblMelting.Text = "994";
+            lblBoiling.Text = "2607";
+            lblDensity.Text = "13.67";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command111_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Cm
+            lblelement.Text = "Cm";
+            lblnum.Text = "96";
+            lblname.Text = "Curium";
+            lblAtomic.Text = "(247)";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "1340";
+            lblBoiling.Text = "3110";
+            lblDensity.Text = "13.51";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command112_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Bk
+            lblelement.Text = "Bk";
+            lblnum.Text = "97";
+            lblname.Text = "Berkelium";
+            lblAtomic.Text = "(247)";
+            lblOxidation.Text = "+3,4";
+            lblMelting.Text = "986";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "14.78";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command113_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Cf
+            lblelement.Text = "Cf";
+            lblnum.Text = "98";
+            lblname.Text = "Californium";
+            lblAtomic.Text = "(251)";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "900";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "15.1";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command114_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Es
+            lblelement.Text = "Es";
+            lblnum.Text = "99";
+            lblname.Text = "Einsteinium";
+            lblAtomic.Text = "(252)";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "860";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command115_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Fm
+            lblelement.Text = "Fm";
+            lblnum.Text = "100";
+            lblname.Text = "Fermium";
+            lblAtomic.Text = "(257)";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command116_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Md
+            lblelement.Text = "Md";
+            lblnum.Text = "101";
+            lblname.Text = "Mendelevium";
+            lblAtomic.Text = "(258)";
+            lblOxidation.Text = "+2,3";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command117_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //No
+            lblelement.Text = "No";
+            lblnum.Text = "102";
+            lblname.Text = "Nobelium";
+            lblAtomic.Text = "(259)";
+            lblOxidation.Text = "+2,3";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "1.3";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
+        private void Command118_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            //Lr
+            lblelement.Text = "Lr";
+            lblnum.Text = "103";
+            lblname.Text = "Lawrencium";
+            lblAtomic.Text = "(262)";
+            lblOxidation.Text = "+3";
+            lblMelting.Text = "-";
+            lblBoiling.Text = "-";
+            lblDensity.Text = "-";
+            lblElectro.Text = "-";
+            lblrad.Text = "-";
+            lblkind.Text = "ARTIFICIALLY PREPARED";
+            Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
+        }
+
         private void mfalink_Click(System.Object eventSender, System.EventArgs eventArgs)
         {
             // The URL goes through "cmd /c start", so the default handler registered for http
