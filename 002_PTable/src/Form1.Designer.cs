@@ -402,6 +402,7 @@ namespace PTable
 			this.Button1.Text = "COPY";
 			this.ToolTip1.SetToolTip(this.Button1, "Copy data of the element to clipboard");
 			this.Button1.UseVisualStyleBackColor = false;
+			this.Button1.Click += new System.EventHandler(this.Button1_Click);
 			//
 			//Button2
 			//
@@ -420,6 +421,7 @@ namespace PTable
 			this.Button2.Text = "History";
 			this.ToolTip1.SetToolTip(this.Button2, "Information of elements you have checked");
 			this.Button2.UseVisualStyleBackColor = false;
+			this.Button2.Click += new System.EventHandler(this.Button2_Click);
 			//
 			//Button3
 			//
@@ -438,6 +440,7 @@ namespace PTable
 			this.Button3.Text = "More";
 			this.ToolTip1.SetToolTip(this.Button3, "More information about the selected element (on wikipedia)");
 			this.Button3.UseVisualStyleBackColor = false;
+			this.Button3.Click += new System.EventHandler(this.Button3_Click);
 			//
 			//Command1
 			//
@@ -3023,6 +3026,7 @@ namespace PTable
 			this.Label1.Text = "1";
 			this.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter;
 			this.Label1.Visible = false;
+			this.Label1.TextChanged += new System.EventHandler(this.Label1_TextChanged);
 			//
 			//ListBox1
 			//

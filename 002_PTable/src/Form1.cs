@@ -2048,6 +2048,36 @@ namespace PTable
             Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
         }
 
+        private void Button1_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            // The shown element's data, with the captions of the form, goes to the clipboard
+            // through the hidden TextBox1.
+            TextBox1.Lines = new string[] { lblelement.Text, lblnum.Text, lblname.Text,
+                Label2.Text + ": " + lblAtomic.Text, Label3.Text + ": " + lblOxidation.Text,
+                Label4.Text + ": " + lblMelting.Text, Label5.Text + ": " + lblBoiling.Text,
+                Label6.Text + ": " + lblDensity.Text, Label30.Text + ": " + lblElectro.Text,
+                Label8.Text + ": " + lblrad.Text };
+            Clipboard.SetText(TextBox1.Text);
+        }
+
+        private void Label1_TextChanged(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            // Every element handler steps Label1 last, so the labels show the checked element
+            // here. Each check is kept, in order, in the hidden TextBox2.
+            TextBox2.AppendText(lblelement.Text + " " + lblname.Text + Environment.NewLine);
+        }
+
+        private void Button2_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            MessageBox.Show(TextBox2.Text, Button2.Text);
+        }
+
+        private void Button3_Click(System.Object eventSender, System.EventArgs eventArgs)
+        {
+            // Opened the same way as mfalink: the article of the shown element's name.
+            Interaction.Shell("cmd /c start https://en.wikipedia.org/wiki/" + lblname.Text, AppWinStyle.MinimizedFocus, false, -1);
+        }
+
         private void mfalink_Click(System.Object eventSender, System.EventArgs eventArgs)
         {
             // The URL goes through "cmd /c start", so the default handler registered for http
