@@ -450,13 +450,13 @@ namespace PTable
             lblelement.Text = "At";
             lblnum.Text = "85";
             lblname.Text = "Astatine";
-            lblAtomic.Text = "(209)";
-            lblOxidation.Text = "+2,4";
-            lblMelting.Text = "254";
-            lblBoiling.Text = "962";
-            lblDensity.Text = "9.4";
-            lblElectro.Text = "2.0";
-            lblrad.Text = "1.53";
+            lblAtomic.Text = "(210)";
+            lblOxidation.Text = "&+1,3,5,7";
+            lblMelting.Text = "302";
+            lblBoiling.Text = "337";
+            lblDensity.Text = "-";
+            lblElectro.Text = "2.2";
+            lblrad.Text = "1.45";
             lblkind.Text = "SOLID";
             Label1.Text = Conversions.ToString(Conversions.ToDouble(Label1.Text) + 1);
         }
