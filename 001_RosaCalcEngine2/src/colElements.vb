@@ -1,0 +1,3 @@
+Public Class colElements
+    Inherits colItems(Of Element)
+End Class
