@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The values the calculation units share while a design runs. The caller fills SysSoluteList and
-''' opens LogFile (FileOpen) before any calculation.
+''' opens LogFile (OpenLogFile) before any calculation.
 ''' </summary>
 Public Module Globals
     Public SysSoluteList As New colComponents
@@ -24,6 +24,19 @@ Public Module Globals
     Public bHysteresisON As Boolean
     Public nRunNumber As Short
     Public colAvals As New Collection
+
+    ''' <summary>
+    ''' Visual Basic file numbers belong to the assembly that opens them, so a caller in another
+    ''' assembly opens and closes the engine's log through these.
+    ''' </summary>
+    Public Sub OpenLogFile(ByVal sPath As String)
+        LogFile = FreeFile()
+        FileOpen(LogFile, sPath, OpenMode.Output)
+    End Sub
+
+    Public Sub CloseLogFile()
+        FileClose(LogFile)
+    End Sub
 End Module
 
 ''' <summary>
