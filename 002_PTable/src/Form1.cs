@@ -2057,6 +2057,8 @@ namespace PTable
                 Label4.Text + ": " + lblMelting.Text, Label5.Text + ": " + lblBoiling.Text,
                 Label6.Text + ": " + lblDensity.Text, Label30.Text + ": " + lblElectro.Text,
                 Label8.Text + ": " + lblrad.Text };
+            // As the labels draw it: a single '&' is a mnemonic marker, "&&" shows one '&'.
+            TextBox1.Text = System.Text.RegularExpressions.Regex.Replace(TextBox1.Text, "&(&?)", "$1");
             Clipboard.SetText(TextBox1.Text);
         }
 

@@ -43,10 +43,10 @@ namespace PTable.Tests
             using (var form = new Form1())
             {
                 form.Show();
-                form.Command1.PerformClick();
+                form.Command59.PerformClick();
                 form.Button1.PerformClick();
-                Assert.Equal(new[] { "H", "1", "Hydrogen", "Atomic Weight: 1.00794", "Oxidation State: +1,-1", "Melting point: -259.14",
-                    "Boiling point: -252.87", "Density: 0.0899", "Electronegativity: 2.1", "Atomic radius: 0.32" },
+                Assert.Equal(new[] { "Si", "14", "Silicon", "Atomic Weight: 28.0855", "Oxidation State: 2,+4", "Melting point: 1410",
+                    "Boiling point: 2355", "Density: 2.24", "Electronegativity: 1.8", "Atomic radius: 1.17" },
                     Clipboard.GetText().Split(new[] { "\r\n", "\n" }, StringSplitOptions.None));
             }
         }
