@@ -2,13 +2,14 @@
 ''' Acid dosing: brings the inlet stream down to pH_Target in the outlet stream. Each mole of H+
 ''' turns one mole of HCO3 into H2CO3 by the carbonic-acid equilibrium
 ''' pH = pKa1 + log10([HCO3]/[H2CO3]) with pKa1 = 6.35, and brings one equivalent of the acid's
-''' anion (Acid_Anion) with it, so the charge balance stays as it was. A target at or above the
+''' anion (SO4) with it, so the charge balance stays as it was. A target at or above the
 ''' stream's carbonate pH doses nothing.
 ''' </summary>
 Public Class pHadjust
     Private Const pKa1 As Double = 6.35
     Private mvarpH_Target As Double
-    Private mvarAcid_Anion As String = "SO4"
+    'The acid dosed is sulfuric: its anion, SO4, must be in the solute set
+    Private Const Acid_Anion As String = "SO4"
     Private mvarInlet_Stream As New Stream("pHadjust.Inlet")
     Private mvarOutlet_Stream As New Stream("pHadjust.Outlet")
 
@@ -18,19 +19,6 @@ Public Class pHadjust
         End Get
         Set(ByVal Value As Double)
             mvarpH_Target = Value
-        End Set
-    End Property
-
-    ''' <summary>
-    ''' Short_Name of the solute the acid adds: "SO4" (sulfuric acid, the default) or "Cl"
-    ''' (hydrochloric acid); it must be in the solute set.
-    ''' </summary>
-    Public Property Acid_Anion() As String
-        Get
-            Acid_Anion = mvarAcid_Anion
-        End Get
-        Set(ByVal Value As String)
-            mvarAcid_Anion = Value
         End Set
     End Property
 
@@ -61,7 +49,7 @@ Public Class pHadjust
         mvarOutlet_Stream.copy_from(mvarInlet_Stream, "pHadjust.perform_calcs")
         HCO3 = mvarOutlet_Stream.Solute("HCO3")
         H2CO3 = mvarOutlet_Stream.Solute("H2CO3")
-        Anion = mvarOutlet_Stream.Solute(mvarAcid_Anion)
+        Anion = mvarOutlet_Stream.Solute(Acid_Anion)
 
         'Carbonate in mmol/L (mg/L over molecular weight), and the HCO3 share at the target pH
         CT = HCO3.Concentration / HCO3.Molecular_Weight + H2CO3.Concentration / H2CO3.Molecular_Weight
