@@ -82,8 +82,8 @@ Public Class Element
     ''' <summary>
     ''' Solves one element. It returns 0 on normal completion; 3 when net pressure is negative or
     ''' the TDS sum exceeds 1,000,000, with the whole feed passed to the concentrate; 4 when the net
-    ''' feed flow is not positive or the permeate takes nearly all of it; and 1 when loop A
-    ''' overruns. A loop C overrun or a runtime error exits with 0 and adds a message to EH.colMsg.
+    ''' feed flow is not positive or the permeate takes nearly all of it; and 1 when loop A or
+    ''' loop C overruns or a runtime error occurs, each adding a message to EH.colMsg.
     ''' </summary>
     Public Function perform_calculations(ByRef ComplexCalc As Boolean) As Short
         Dim tracker_dimension As Short = 5
@@ -259,7 +259,7 @@ Public Class Element
 
             Pc3 = 0
             For i3 = 1 To CurFeed.Solute.Count
-                Pc3 = Pc3 + Permeate.Solute(i3).Concentration - 1
+                Pc3 = Pc3 + Permeate.Solute(i3).Concentration
             Next i3
             perm_OP = Pc3 * Pc2
             ' basic starting feed pressure
@@ -491,11 +491,12 @@ Public Class Element
             FeedP_test = (CurFeed.Pressure - pdrop / 2 - Pc1 + perm_OP) * effectiveA
             iLoop += 1
             Mem_FP_feed = FeedP_test
-            ' Bracket update. A test below the trial flux makes the trial the new upper bound, and
-            ' an upper bound under 1e-7 collapses onto the lower one. A test above the trial makes
-            ' the trial the new lower bound.
+            ' Bracket update. A test equal to the trial flux closes the bracket on it. A test below
+            ' the trial flux makes the trial the new upper bound, and an upper bound under 1e-7
+            ' collapses onto the lower one. A test above the trial makes the trial the new lower bound.
             If FeedP_test = FeedP_feed Then
-                FeedP_desired = CDbl(OsmoticFlag = FeedP_feed)
+                FeedP_desired = FeedP_feed
+                OsmoticFlag = FeedP_feed
             ElseIf FeedP_test < FeedP_feed Then
                 FeedP_desired = FeedP_feed
                 If FeedP_desired < 0.0000001 Then FeedP_desired = OsmoticFlag
@@ -540,7 +541,7 @@ Public Class Element
 
             If iLoop > MaxLoops Then
                 EH.colMsg.Add("Loop C exceeded " & MaxLoops & " in cElement:perform_calculations.")
-                Exit Function
+                Return 1
             End If
             If Double.IsNaN(OsmoticFlag) Then OsmoticFlag = 0
         Loop Until bConverged And Math.Abs(FeedP_desired - OsmoticFlag) <= 0.0005 * FeedP_desired
@@ -610,7 +611,7 @@ Public Class Element
         Exit Function
 ErrorHandler:
         EH.colMsg.Add("*Exception in Element:perform_calculations: " & Err.Description)
-        Exit Function
+        perform_calculations = 1
     End Function
     ''' <summary>
     ''' Runs the complex ionic model for charged solutes above concentration 1. Values are converted

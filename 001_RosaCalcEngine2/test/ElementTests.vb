@@ -51,6 +51,26 @@ Public Class ElementTests
     End Sub
 
     <Fact>
+    Public Sub FullyFouledMembranePassesNoWaterAndTheFluxSearchEnds()
+        ' Fouling factor 0 gives a flux test equal to the trial flux (0): the bracket closes there.
+        Dim f As Stream = BrackishFeed(10, 200)
+        Dim e As Element = NewElement(f)
+        e.Membrane.Fouling_Factor = 0
+        Assert.Equal(0S, e.perform_calculations(False))
+        Assert.Equal(0, e.Permeate_Stream.flow)
+        Assert.Equal(f.flow, e.Concentrate_Stream.flow, 9)
+        Assert.Empty(EH.colMsg)
+    End Sub
+
+    <Fact>
+    Public Sub ExceptionIsLoggedAndReturnedAsCodeOne()
+        Dim e As Element = NewElement(BrackishFeed(10, 200))
+        e.Membrane = Nothing
+        Assert.Equal(1S, e.perform_calculations(False))
+        Assert.StartsWith("*Exception in Element:perform_calculations", CStr(EH.colMsg(1)))
+    End Sub
+
+    <Fact>
     Public Sub ComplexIonicPathRunsOnlyForNF2MembranesAndGivesANeutralPermeate()
         Dim simple As Element = NewElement(BrackishFeed(10, 100), "NF 270")
         Dim complex As Element = NewElement(BrackishFeed(10, 100), "NF 270")
