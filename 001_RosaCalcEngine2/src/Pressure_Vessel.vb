@@ -250,15 +250,16 @@ Public Class Pressure_Vessel
             'Rc will contain element return code
             RC = Me.Element.Item(i).perform_calculations(ComplexCalc)
 
+            If bPermeateSplit = True And nElementWhichSplitOccurs = i And sCurrentStage = "P1 S1" Then
+                ResetConstructionData(i)
+            End If
+
             'Check the value of the return code from the previous element
             If RC = 1 Then
                 'We encounted an error that is really uncommon - error return code
+                Me.mvarPermeate_Stream.Pressure = PermPressure
                 perform_calculations = RC
                 Exit Function
-            End If
-
-            If bPermeateSplit = True And nElementWhichSplitOccurs = i And sCurrentStage = "P1 S1" Then
-                ResetConstructionData(i)
             End If
 
             'If RC is anything other than a zero, 3, or 4, remember it
@@ -268,6 +269,7 @@ Public Class Pressure_Vessel
                 ' permeate is still merged.
                 erc = RC
                 If RC <> 3 And RC <> 4 Then
+                    Me.mvarPermeate_Stream.Pressure = PermPressure
                     perform_calculations = erc
                     Exit Function
                 End If
@@ -299,8 +301,8 @@ Public Class Pressure_Vessel
         Exit Function
 ErrHandler:
         EH.colMsg.Add("*Exception in Pressure_Vessel:perform_calculations: " & Err.Description)
-        ' Exceptions are logged, not rethrown, and the function returns erc.
-        perform_calculations = erc
+        ' Exceptions are logged, not rethrown, and returned as the error code 1.
+        perform_calculations = 1
 
     End Function
 

@@ -43,6 +43,22 @@ Public Class PressureVesselTests
     End Sub
 
     <Fact>
+    Public Sub FailuresReturnCodeOneAndKeepThePermeatePressure()
+        ' An exception in the vessel itself (no elements to calculate).
+        Dim pv As Pressure_Vessel = NewVessel(BrackishFeed(40, 200), 0)
+        Assert.Equal(1S, pv.perform_calculations(False))
+        Assert.StartsWith("*Exception in Pressure_Vessel:perform_calculations", CStr(EH.colMsg(1)))
+
+        ' Code 1 from a later element: the vessel's permeate pressure is the one it started with.
+        pv = NewVessel(BrackishFeed(40, 200), 3)
+        pv.Permeate_Stream.Pressure = 5
+        pv.perform_calculations(False)
+        pv.Element(2).Membrane = Nothing
+        Assert.Equal(1S, pv.perform_calculations(False))
+        Assert.Equal(5, pv.Permeate_Stream.Pressure)
+    End Sub
+
+    <Fact>
     Public Sub PermeateSplitScalesTheSplitElementForOneCallAndRestoresIt()
         Dim whole As Pressure_Vessel = NewVessel(BrackishFeed(40, 200), 6)
         whole.perform_calculations(False)
