@@ -188,7 +188,8 @@ Public Class ROSystem
             Err.Raise(vbObjectError + 1000, "DoCalc", "The ROSA calculation engine failed to converge in " & 2000 & " iterations." & vbCrLf & "Please review your design and make changes to allow ROSA to complete the calculation.")
         End If
 
-        ' Appends to the name on every run, so repeated runs accumulate suffixes.
+        ' The suffix replaces the one an earlier run left on the name.
+        If InStr(mvarSystemName, "  iter: ") > 0 Then mvarSystemName = Left(mvarSystemName, InStr(mvarSystemName, "  iter: ") - 1)
         mvarSystemName = mvarSystemName & "  iter: " & CumIt & "  err: " & RC
 
         TimeAtEnd = Timer
