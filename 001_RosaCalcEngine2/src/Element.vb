@@ -97,7 +97,7 @@ Public Class Element
         Dim iLoop As Integer
         Dim j As Integer
         Dim success As Short
-        Dim DidCompact2 As Boolean
+        Dim bSolutesDone As Boolean
         Dim bConverged As Boolean
         Dim bCapped As Boolean
         Dim bComplexAllowed As Boolean
@@ -110,23 +110,23 @@ Public Class Element
         Dim Fs() As Double
         Dim PolarTempExp2() As Double
         Dim kk As Double
-        Dim FeedCond As Double
+        Dim FeedTDS As Double
         Dim FeedCOP As Double
         Dim pavg As Double
         Dim effectiveA As Double
-        Dim FeedP_min As Double
-        Dim FeedP_max As Double
-        Dim FeedP_desired As Double
-        Dim FeedP_feed As Double
-        Dim FeedP_test As Double
-        Dim OsmoticFlag As Double
-        Dim Pc1 As Double
-        Dim Pc2 As Double
-        Dim Pc3 As Double
-        Dim Pc4 As Double
+        Dim Flux_min As Double
+        Dim Flux_max As Double
+        Dim Flux_high As Double
+        Dim Flux As Double
+        Dim Flux_test As Double
+        Dim Flux_low As Double
+        Dim feed_OP As Double
+        Dim OP_per_TDS As Double
+        Dim perm_TDS As Double
+        Dim Flux_flow_limit As Double
         Dim perm_OP As Double
         Dim Mem_perm_OP As Double
-        Dim Mem_FP_feed As Double
+        Dim Mem_Flux As Double
         Dim pdrop As Double
         Dim delta As Double
         Dim i3 As Short
@@ -171,11 +171,11 @@ Public Class Element
             Return 4
         End If
 
-        FeedCond = 0
+        FeedTDS = 0
         For i3 = 1 To CurFeed.Solute.Count
-            FeedCond += CurFeed.Solute(i3).Concentration
+            FeedTDS += CurFeed.Solute(i3).Concentration
         Next i3
-        If FeedCond > 1000000 Then
+        If FeedTDS > 1000000 Then
             EH.colMsg.Add("FeedTDS > 1000000")
             Permeate.flow = 0
             Concentrate.copy_from(Feed, "Element.perform_calcs")
@@ -193,39 +193,37 @@ Public Class Element
         Next i3
 
         Me.Membrane.Feed_Stream = CurFeed
-        Me.Membrane.CalculateDms(FeedCond)
-        FeedP_min = 0
+        Me.Membrane.CalculateDms(FeedTDS)
+        Flux_min = 0
         ' The flux upper bound is the smallest of: net pressure × effectiveA, 99% of the feed flow
         ' over the area in ft² (10.764 ft² per m²), and 0.0694.
-        FeedP_max = CurFeed.Pressure * effectiveA
+        Flux_max = CurFeed.Pressure * effectiveA
         ' For example, a flow of 100 over 37 m² gives 99/398.3 ≈ 0.249, which the 0.0694 limit
         ' then replaces.
-        Pc4 = CurFeed.flow * 0.99 / (Construction.Effective_Surface_Area * 10.764)
-        If Pc4 < FeedP_max Then FeedP_max = Pc4
-        If 0.0694 < FeedP_max Then FeedP_max = 0.0694
+        Flux_flow_limit = CurFeed.flow * 0.99 / (Construction.Effective_Surface_Area * 10.764)
+        If Flux_flow_limit < Flux_max Then Flux_max = Flux_flow_limit
+        If 0.0694 < Flux_max Then Flux_max = 0.0694
         Permeate.temperature = CurFeed.temperature
-        ' OsmoticFlag and FeedP_desired serve as the lower and upper bounds of a flux bracket for
-        ' the search loops.
-        OsmoticFlag = FeedP_min
-        FeedP_desired = FeedP_max
-        Pc1 = CurFeed.osmotic_pressure
+        Flux_low = Flux_min
+        Flux_high = Flux_max
+        feed_OP = CurFeed.osmotic_pressure
         ' Osmotic pressure per unit of summed concentration, used to scale permeate TDS into
-        ' permeate osmotic pressure. This assumes FeedCond is not zero.
-        Pc2 = Pc1 / FeedCond
-        Pc3 = 0
+        ' permeate osmotic pressure. This assumes FeedTDS is not zero.
+        OP_per_TDS = feed_OP / FeedTDS
+        perm_TDS = 0
         For i3 = 1 To CurFeed.Solute.Count
-            Pc3 += Permeate.Solute(i3).Concentration
+            perm_TDS += Permeate.Solute(i3).Concentration
         Next i3
-        perm_OP = Pc3 * Pc2
-        ' basic starting feed pressure
-        FeedP_feed = (CurFeed.Pressure - Element_Pressure_Drop(CurFeed) / 2 - Pc1 + perm_OP) * effectiveA
+        perm_OP = perm_TDS * OP_per_TDS
+        ' basic starting flux
+        Flux = (CurFeed.Pressure - Element_Pressure_Drop(CurFeed) / 2 - feed_OP + perm_OP) * effectiveA
         ' Keep the starting flux inside the bracket. Above the bracket it is clipped to the upper
         ' bound; below it, it is set to the midpoint.
-        If FeedP_feed > FeedP_desired Then
-            FeedP_feed = FeedP_desired
+        If Flux > Flux_high Then
+            Flux = Flux_high
         End If
-        If FeedP_feed < OsmoticFlag Then
-            FeedP_feed = (OsmoticFlag + FeedP_desired) / 2
+        If Flux < Flux_low Then
+            Flux = (Flux_low + Flux_high) / 2
         End If
         ' Outer solution loop
         iLoop = 0
@@ -234,7 +232,7 @@ Public Class Element
         ' which catches oscillation.
         Do
             iLoop += 1
-            Mem_FP_feed = FeedP_feed
+            Mem_Flux = Flux
             Mem_perm_OP = perm_OP
             FeedCOP = 0
             For i3 = 1 To CurFeed.Solute.Count
@@ -244,7 +242,7 @@ Public Class Element
             For i3 = 1 To CurFeed.Solute.Count
                 ' Cp = Cf·B/(Jw+B). For example, Cf 1000, B 0.001 and flux 0.05 give
                 ' 1000·0.001/0.051 ≈ 19.6.
-                Permeate.Solute(i3).Concentration = CurFeed.Solute(i3).Concentration * eMembrane.B_value_Na_stream(i3).Value / (FeedP_feed + eMembrane.B_value_Na_stream(i3).Value)
+                Permeate.Solute(i3).Concentration = CurFeed.Solute(i3).Concentration * eMembrane.B_value_Na_stream(i3).Value / (Flux + eMembrane.B_value_Na_stream(i3).Value)
                 FeedCOP = FeedCOP + Permeate.Solute(i3).Concentration
             Next i3
             FeedCOP = 0
@@ -257,29 +255,29 @@ Public Class Element
             Permeate.Solute("H2CO3").Concentration = CurFeed.Solute("H2CO3").Concentration
             Permeate.correct_charge_imbalance("A (Permeate)")
 
-            Pc3 = 0
+            perm_TDS = 0
             For i3 = 1 To CurFeed.Solute.Count
-                Pc3 = Pc3 + Permeate.Solute(i3).Concentration
+                perm_TDS = perm_TDS + Permeate.Solute(i3).Concentration
             Next i3
-            perm_OP = Pc3 * Pc2
-            ' basic starting feed pressure
-            FeedP_feed = (CurFeed.Pressure - _
-                    Element_Pressure_Drop(CurFeed) / 2 - Pc1 + perm_OP) * effectiveA
+            perm_OP = perm_TDS * OP_per_TDS
+            ' basic starting flux
+            Flux = (CurFeed.Pressure - _
+                    Element_Pressure_Drop(CurFeed) / 2 - feed_OP + perm_OP) * effectiveA
 
             ' A falling estimate makes the previous flux the new upper bound, and a rising one
             ' makes it the new lower bound.
-            If FeedP_feed < Mem_FP_feed And Mem_FP_feed < FeedP_desired Then
-                FeedP_desired = Mem_FP_feed
+            If Flux < Mem_Flux And Mem_Flux < Flux_high Then
+                Flux_high = Mem_Flux
             End If
-            If FeedP_feed > Mem_FP_feed And Mem_FP_feed > OsmoticFlag Then
-                OsmoticFlag = Mem_FP_feed
-            End If
-
-            If FeedP_feed <= OsmoticFlag Or FeedP_feed >= FeedP_desired Then
-                FeedP_feed = (FeedP_desired + OsmoticFlag) / 2
+            If Flux > Mem_Flux And Mem_Flux > Flux_low Then
+                Flux_low = Mem_Flux
             End If
 
-            '  perform the simple look ahead solution on FeedP_feed to make sure you are
+            If Flux <= Flux_low Or Flux >= Flux_high Then
+                Flux = (Flux_high + Flux_low) / 2
+            End If
+
+            '  perform the simple look ahead solution on Flux to make sure you are
             '  not looping back and work forward
             c(tracker_dimension - 4) = c(tracker_dimension - 3)
             c(tracker_dimension - 3) = c(tracker_dimension - 2)
@@ -297,9 +295,9 @@ Public Class Element
             End If
         Loop Until Math.Abs(Mem_perm_OP - perm_OP) < 0.005 * perm_OP Or perm_OP < 0 Or Math.Abs(pavg - perm_OP) < 0.01 * Math.Abs(pavg)
         ' now mem workspace is filled with result info
-        OsmoticFlag = FeedP_min
+        Flux_low = Flux_min
         ' Loop C starts again from the full flux range.
-        FeedP_desired = FeedP_max
+        Flux_high = Flux_max
         perm_OP = Permeate.osmotic_pressure
         iComplexPass = 1
         ' The complex ionic path needs both the caller's flag and a membrane ID whose first four
@@ -307,12 +305,12 @@ Public Class Element
         bComplexAllowed = ComplexCalc And Left(eMembrane.ID, 4) = "NF 2"
         ComplexIonicFlag = bComplexAllowed
         iLoop = 0
-        ' Loop C finds the flux. It ends only when bConverged is set and the bracket [OsmoticFlag,
-        ' FeedP_desired] is within 0.05% of its upper end.
+        ' Loop C finds the flux. It ends only when bConverged is set and the bracket [Flux_low,
+        ' Flux_high] is within 0.05% of its upper end.
         Do
             MidFeed.copy_from(CurFeed, "Element.perform_calcs")
             ' Permeate flow = flux × area in ft².
-            Permeate.flow = FeedP_feed * Construction.Effective_Surface_Area * 10.764
+            Permeate.flow = Flux * Construction.Effective_Surface_Area * 10.764
 
             Concentrate.flow = CurFeed.flow - Permeate.flow
             If Concentrate.flow < 0 Then
@@ -321,7 +319,7 @@ Public Class Element
             ' The mid-element flow is the mean of the inlet and concentrate flows and sets the
             ' cross-flow used for polarization.
             MidFeed.flow = (CurFeed.flow + Concentrate.flow) / 2
-            Me.GetPolarTempExp(PolarTempExp2, FeedP_feed, MidFeed.flow, Feed)
+            Me.GetPolarTempExp(PolarTempExp2, Flux, MidFeed.flow, Feed)
 
             FeedCOP = 0
             For i3 = 1 To CurFeed.Solute.Count
@@ -336,9 +334,9 @@ Public Class Element
                     ' Passes 1 and 2 make the same call. Any later pass value makes no call and
                     ' leaves the permeate unchanged.
                     Case 1
-                        DoComplexIonicCalc(FeedP_feed, PolarTempExp2)
+                        DoComplexIonicCalc(Flux, PolarTempExp2)
                     Case 2
-                        DoComplexIonicCalc(FeedP_feed, PolarTempExp2)
+                        DoComplexIonicCalc(Flux, PolarTempExp2)
                 End Select
 
                 ' redefine the concentrations given previous results
@@ -406,7 +404,7 @@ Public Class Element
                     Me.Membrane.Feed_Stream = MidMembrane
                     Me.Membrane.Permeate_Stream = Permeate
 
-                    Me.Membrane.perform_calculations(FeedP_feed)
+                    Me.Membrane.perform_calculations(Flux)
                     Permeate.Solute("H2CO3").Concentration = CurFeed.Solute("H2CO3").Concentration
                     ' No permeate solute may exceed its feed concentration.
                     bCapped = False
@@ -420,14 +418,14 @@ Public Class Element
                     Next i3
                     Permeate.correct_charge_imbalance("B (Permeate)")
 
-                    DidCompact2 = True
+                    bSolutesDone = True
                     bConverged = True
 
                     For i3 = 1 To Permeate.Solute.Count
                         dSolute(i3, 2) = dSolute(i3, 1)
                         dSolute(i3, 1) = Permeate.Solute(i3).Concentration - FP.Solute(i3).Concentration
                         ' A solute counts as unconverged when it changes by more than 0.5% of the
-                        ' old and new sum and its concentration exceeds 1e-5. DidCompact2 stays
+                        ' old and new sum and its concentration exceeds 1e-5. bSolutesDone stays
                         ' False, which repeats the inner loop, only for a rise above 1 or when the
                         ' bracket is narrower than 5% of its upper end. Otherwise the inner loop
                         ' exits and the outer loop carries on.
@@ -435,16 +433,16 @@ Public Class Element
                             If Permeate.Solute(i3).Concentration > 0.00001 Then
                                 bConverged = False
                                 If Permeate.Solute(i3).Concentration - FP.Solute(i3).Concentration > 1 Then
-                                    DidCompact2 = False
+                                    bSolutesDone = False
                                 Else
-                                    If FeedP_desired - OsmoticFlag < 0.05 * FeedP_desired Then
-                                        DidCompact2 = False
+                                    If Flux_high - Flux_low < 0.05 * Flux_high Then
+                                        bSolutesDone = False
                                     End If
                                 End If
                                 ' Damping toward the previous permeate: 75/25 normally, 50/50 once
                                 ' the bracket is within 0.5%. An extra 50/50 step on every tenth
                                 ' combined count damps cycling.
-                                If FeedP_desired - OsmoticFlag < 0.005 * FeedP_desired Then
+                                If Flux_high - Flux_low < 0.005 * Flux_high Then
                                     Permeate.Solute(i3).Concentration = 0.5 * Permeate.Solute(i3).Concentration + 0.5 * FP.Solute(i3).Concentration
                                 Else
                                     Permeate.Solute(i3).Concentration = 0.75 * Permeate.Solute(i3).Concentration + 0.25 * FP.Solute(i3).Concentration
@@ -462,21 +460,21 @@ Public Class Element
                     ' Once the combined count passes MaxLoops, both flags are forced so that the
                     ' loops can end.
                     If iLoop + j > MaxLoops Then
-                        DidCompact2 = True
+                        bSolutesDone = True
                         bConverged = True
                     End If
-                    If Double.IsNaN(OsmoticFlag) Then OsmoticFlag = 0
+                    If Double.IsNaN(Flux_low) Then Flux_low = 0
                     For i3 = 1 To Permeate.Solute.Count
                         ' A negative permeate value is reset to half the feed value.
                         If Permeate.Solute(i3).Concentration < 0 Then
                             Permeate.Solute(i3).Concentration = 0.5 * CurFeed.Solute(i3).Concentration
                         End If
                     Next i3
-                Loop Until DidCompact2
+                Loop Until bSolutesDone
                 If j > iMaxSoluteLoops Then iMaxSoluteLoops = j
             End If
             'compute last MidMembrane bl osmotic pressure
-            Pc1 = MidMembrane.osmotic_pressure
+            feed_OP = MidMembrane.osmotic_pressure
 
             perm_OP = Permeate.osmotic_pressure
             ' If the drop exceeds the net feed pressure it is treated as zero, so the driving
@@ -485,57 +483,57 @@ Public Class Element
             If pdrop > CurFeed.Pressure Then
                 pdrop = 0
             End If
-            ' New flux estimate from the updated boundary-layer osmotic pressure (Pc1) and
+            ' New flux estimate from the updated boundary-layer osmotic pressure (feed_OP) and
             ' permeate osmotic pressure. Half the pressure drop is taken as the mean loss along
             ' the element.
-            FeedP_test = (CurFeed.Pressure - pdrop / 2 - Pc1 + perm_OP) * effectiveA
+            Flux_test = (CurFeed.Pressure - pdrop / 2 - feed_OP + perm_OP) * effectiveA
             iLoop += 1
-            Mem_FP_feed = FeedP_test
+            Mem_Flux = Flux_test
             ' Bracket update. A test equal to the trial flux closes the bracket on it. A test below
             ' the trial flux makes the trial the new upper bound, and an upper bound under 1e-7
             ' collapses onto the lower one. A test above the trial makes the trial the new lower bound.
-            If FeedP_test = FeedP_feed Then
-                FeedP_desired = FeedP_feed
-                OsmoticFlag = FeedP_feed
-            ElseIf FeedP_test < FeedP_feed Then
-                FeedP_desired = FeedP_feed
-                If FeedP_desired < 0.0000001 Then FeedP_desired = OsmoticFlag
+            If Flux_test = Flux Then
+                Flux_high = Flux
+                Flux_low = Flux
+            ElseIf Flux_test < Flux Then
+                Flux_high = Flux
+                If Flux_high < 0.0000001 Then Flux_high = Flux_low
             Else
-                OsmoticFlag = FeedP_feed
+                Flux_low = Flux
             End If
 
             ' Bisection guard: a test value outside the bracket, or within 10% of either end, is
             ' replaced by the midpoint. For example, with a bracket of 0.02 to 0.06, delta is
             ' 0.004, and a test of 0.059 (≥ 0.056) gives 0.04.
-            delta = (FeedP_desired - OsmoticFlag) / 10
-            If FeedP_test <= OsmoticFlag + delta Or FeedP_test >= FeedP_desired - delta Then
-                FeedP_feed = (FeedP_desired + OsmoticFlag) / 2
+            delta = (Flux_high - Flux_low) / 10
+            If Flux_test <= Flux_low + delta Or Flux_test >= Flux_high - delta Then
+                Flux = (Flux_high + Flux_low) / 2
             Else
-                FeedP_feed = FeedP_test
+                Flux = Flux_test
             End If
 
-            If ComplexIonicFlag And FeedP_desired - OsmoticFlag <= 0.0005 * FeedP_desired Then
+            If ComplexIonicFlag And Flux_high - Flux_low <= 0.0005 * Flux_high Then
                 iComplexPass = iComplexPass + 1
                 If iComplexPass < 2 Then
-                    ' expand range (essentially recalculate the ranges for FeedP_desired and OsmoticFlag
-                    ' centered around FeedP_feed
-                    FeedP_desired = FeedP_desired * 2
-                    If FeedP_desired > FeedP_max Then FeedP_desired = FeedP_max
-                    OsmoticFlag = OsmoticFlag / 2
-                    If OsmoticFlag < FeedP_min Then OsmoticFlag = FeedP_min
+                    ' expand range (essentially recalculate the ranges for Flux_high and Flux_low
+                    ' centered around Flux
+                    Flux_high = Flux_high * 2
+                    If Flux_high > Flux_max Then Flux_high = Flux_max
+                    Flux_low = Flux_low / 2
+                    If Flux_low < Flux_min Then Flux_low = Flux_min
                 End If
             End If
             ' When the simple solution has narrowed the bracket, the range is widened (upper ×2,
             ' lower ÷2, clamped to the starting limits) and the complex ionic calculation takes
             ' over.
-            If bComplexAllowed And Not ComplexIonicFlag And FeedP_desired - OsmoticFlag <= 0.0005 * FeedP_desired Then
+            If bComplexAllowed And Not ComplexIonicFlag And Flux_high - Flux_low <= 0.0005 * Flux_high Then
                 ' you ran the simple solution already, now run the complex algorithm
-                ' expand range (essentially recalculate the ranges for FeedP_desired and OsmoticFlag
-                ' centered around FeedP_feed
-                FeedP_desired = FeedP_desired * 2
-                If FeedP_desired > FeedP_max Then FeedP_desired = FeedP_max
-                OsmoticFlag = OsmoticFlag / 2
-                If OsmoticFlag < FeedP_min Then OsmoticFlag = FeedP_min
+                ' expand range (essentially recalculate the ranges for Flux_high and Flux_low
+                ' centered around Flux
+                Flux_high = Flux_high * 2
+                If Flux_high > Flux_max Then Flux_high = Flux_max
+                Flux_low = Flux_low / 2
+                If Flux_low < Flux_min Then Flux_low = Flux_min
                 ComplexIonicFlag = True
             End If
 
@@ -543,15 +541,15 @@ Public Class Element
                 EH.colMsg.Add("Loop C exceeded " & MaxLoops & " in cElement:perform_calculations.")
                 Return 1
             End If
-            If Double.IsNaN(OsmoticFlag) Then OsmoticFlag = 0
-        Loop Until bConverged And Math.Abs(FeedP_desired - OsmoticFlag) <= 0.0005 * FeedP_desired
+            If Double.IsNaN(Flux_low) Then Flux_low = 0
+        Loop Until bConverged And Math.Abs(Flux_high - Flux_low) <= 0.0005 * Flux_high
         FeedCOP = 0
         For i3 = 1 To CurFeed.Solute.Count
             FeedCOP += CurFeed.Solute(i3).Concentration
         Next i3
 
         If iLoop > iMaxOuterLoops Then iMaxOuterLoops = iLoop
-        FeedP_feed = (OsmoticFlag + FeedP_desired) / 2
+        Flux = (Flux_low + Flux_high) / 2
         If pdrop < CurFeed.Pressure Then
             Concentrate.Pressure = CurFeed.Pressure - pdrop
         Else
