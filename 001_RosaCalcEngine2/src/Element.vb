@@ -96,22 +96,17 @@ Public Class Element
         Dim iMaxSoluteLoops As Integer
         Dim iLoop As Integer
         Dim j As Integer
-        Dim success As Short
         Dim bSolutesDone As Boolean
         Dim bConverged As Boolean
         Dim bCapped As Boolean
         Dim bComplexAllowed As Boolean
         Dim ComplexIonicFlag As Boolean
         Dim iComplexPass As Integer
-        Dim nMaxOutputArray As Short
         Dim dSolute(,) As Double
-        Dim iSolute(,) As Integer
         Dim c() As Double
         Dim Fs() As Double
         Dim PolarTempExp2() As Double
-        Dim kk As Double
         Dim FeedTDS As Double
-        Dim FeedCOP As Double
         Dim pavg As Double
         Dim effectiveA As Double
         Dim Flux_min As Double
@@ -133,11 +128,8 @@ Public Class Element
 
         ReDim dSolute(40, 2)
         MaxLoops = 5000
-        FeedCOP = 0
         ReDim c(5)
         pavg = 0
-        nMaxOutputArray = 18
-        ReDim iSolute(MaxLoops, nMaxOutputArray)
         On Error GoTo ErrorHandler
 
         lElementCnt += 1
@@ -146,9 +138,6 @@ Public Class Element
         If iMaxOuterLoops = 0 Then iMaxOuterLoops = 20
         ReDim Fs(Feed.Solute.Count)
         ReDim PolarTempExp2(Feed.Solute.Count)
-        success = 0
-
-        kk = 0
 
         ' The bypass share never meets the membrane and rejoins the concentrate at the end. For
         ' example, a feed of 100 with a factor of 0.02 gives a bypass of 2 and a CurFeed of 98.
@@ -187,10 +176,6 @@ Public Class Element
         ' The water permeability actually used: fouling × A from effective_A_value3 × temperature
         ' factor. Flux = net driving pressure × effectiveA.
         effectiveA = Me.Membrane.Fouling_Factor * Me.effective_A_value3(CurFeed.osmotic_pressure, CurFeed.Pressure) * Me.temperature_correction_factor(Feed.temperature)
-        FeedCOP = 0
-        For i3 = 1 To CurFeed.Solute.Count
-            FeedCOP += CurFeed.Solute(i3).Concentration
-        Next i3
 
         Me.Membrane.Feed_Stream = CurFeed
         Me.Membrane.CalculateDms(FeedTDS)
@@ -234,20 +219,10 @@ Public Class Element
             iLoop += 1
             Mem_Flux = Flux
             Mem_perm_OP = perm_OP
-            FeedCOP = 0
-            For i3 = 1 To CurFeed.Solute.Count
-                FeedCOP += CurFeed.Solute(i3).Concentration
-            Next i3
-            FeedCOP = 0
             For i3 = 1 To CurFeed.Solute.Count
                 ' Cp = Cf·B/(Jw+B). For example, Cf 1000, B 0.001 and flux 0.05 give
                 ' 1000·0.001/0.051 ≈ 19.6.
                 Permeate.Solute(i3).Concentration = CurFeed.Solute(i3).Concentration * eMembrane.B_value_Na_stream(i3).Value / (Flux + eMembrane.B_value_Na_stream(i3).Value)
-                FeedCOP = FeedCOP + Permeate.Solute(i3).Concentration
-            Next i3
-            FeedCOP = 0
-            For i3 = 1 To CurFeed.Solute.Count
-                FeedCOP += CurFeed.Solute(i3).Concentration
             Next i3
 
             ' H2CO3 is passed unrejected, with its permeate value set to the feed value. The
@@ -321,11 +296,6 @@ Public Class Element
             MidFeed.flow = (CurFeed.flow + Concentrate.flow) / 2
             Me.GetPolarTempExp(PolarTempExp2, Flux, MidFeed.flow, Feed)
 
-            FeedCOP = 0
-            For i3 = 1 To CurFeed.Solute.Count
-                FeedCOP += PolarTempExp2(i3)
-            Next i3
-
             ' The complex path makes one ionic pass per outer iteration with no inner loop.
             ' bConverged is set directly, so only the bracket width ends loop C.
             If ComplexIonicFlag Then
@@ -342,7 +312,6 @@ Public Class Element
                 ' redefine the concentrations given previous results
                 bConverged = True
                 ' calculate midfeed tds given permeate concentrations for charge ions
-                FeedCOP = 0
                 For i3 = 1 To CurFeed.Solute.Count
                     ' Solute mass balance to the mid-element: Cm = (Qf·Cf − (Qf−Qm)·Cp)/Qm. For
                     ' example, Qf 100, Qm 90, Cf 1000 and Cp 10 give (100000−100)/90 ≈ 1110. A
@@ -353,12 +322,10 @@ Public Class Element
                     If MidFeed.Solute(i3).Concentration < 0 Then
                         MidFeed.Solute(i3).Concentration = CurFeed.Solute(i3).Concentration / 2
                     End If
-                    FeedCOP += MidFeed.Solute(i3).Concentration
                 Next i3
 
                 '  redefine the boundary layer from the midfeed and permeate concentrations
                 MidMembrane.copy_from(MidFeed, "Element.perform_calcs")
-                FeedCOP = 0
                 For i3 = 1 To MidMembrane.Solute.Count
                     If MidMembrane.Solute(i3).Concentration > 0 Then
                         ' Polarization factor Fs = Cp/Cm + E·(Cm−Cp)/Cm, floored at 1. For
@@ -367,7 +334,6 @@ Public Class Element
                         Fs(i3) = Permeate.Solute(i3).Concentration / MidMembrane.Solute(i3).Concentration + PolarTempExp2(i3) * (MidMembrane.Solute(i3).Concentration - Permeate.Solute(i3).Concentration) / MidMembrane.Solute(i3).Concentration
                         If Fs(i3) < 1 Then Fs(i3) = 1
                         MidMembrane.Solute(i3).Concentration = MidFeed.Solute(i3).Concentration * Fs(i3)
-                        FeedCOP += MidMembrane.Solute(i3).Concentration
                     End If
                 Next i3
             Else
@@ -384,19 +350,13 @@ Public Class Element
                             MidFeed.Solute(i3).Concentration = CurFeed.Solute(i3).Concentration / 2
                         End If
                     Next i3
-                    FeedCOP = 0
-                    For i3 = 1 To CurFeed.Solute.Count
-                        FeedCOP += MidFeed.Solute(i3).Concentration
-                    Next i3
                     MidMembrane.copy_from(MidFeed, "Element.perform_calcs")
-                    FeedCOP = 0
                     For i3 = 1 To MidMembrane.Solute.Count
                         If MidMembrane.Solute(i3).Concentration > 0 Then
                             Fs(i3) = Permeate.Solute(i3).Concentration / MidMembrane.Solute(i3).Concentration + PolarTempExp2(i3) * (MidMembrane.Solute(i3).Concentration - Permeate.Solute(i3).Concentration) / MidMembrane.Solute(i3).Concentration
                             If Fs(i3) < 1 Then Fs(i3) = 1
                             MidMembrane.Solute(i3).Concentration = MidFeed.Solute(i3).Concentration * Fs(i3)
                         End If
-                        FeedCOP += MidMembrane.Solute(i3).Concentration
                     Next i3
                     MidMembrane.correct_charge_imbalance("D (MidMembrane)")
 
@@ -408,13 +368,11 @@ Public Class Element
                     Permeate.Solute("H2CO3").Concentration = CurFeed.Solute("H2CO3").Concentration
                     ' No permeate solute may exceed its feed concentration.
                     bCapped = False
-                    FeedCOP = 0
                     For i3 = 1 To CurFeed.Solute.Count
                         If Permeate.Solute(i3).Concentration > CurFeed.Solute(i3).Concentration Then
                             bCapped = True
                             Permeate.Solute(i3).Concentration = CurFeed.Solute(i3).Concentration
                         End If
-                        FeedCOP += Permeate.Solute(i3).Concentration
                     Next i3
                     Permeate.correct_charge_imbalance("B (Permeate)")
 
@@ -543,10 +501,6 @@ Public Class Element
             End If
             If Double.IsNaN(Flux_low) Then Flux_low = 0
         Loop Until bConverged And Math.Abs(Flux_high - Flux_low) <= 0.0005 * Flux_high
-        FeedCOP = 0
-        For i3 = 1 To CurFeed.Solute.Count
-            FeedCOP += CurFeed.Solute(i3).Concentration
-        Next i3
 
         If iLoop > iMaxOuterLoops Then iMaxOuterLoops = iLoop
         Flux = (Flux_low + Flux_high) / 2
@@ -582,10 +536,6 @@ Public Class Element
                 Concentrate.Solute(i3).Concentration = ((CurFeed.Solute(i3).Concentration * CurFeed.flow) - (Permeate.Solute(i3).Concentration * Permeate.flow)) / Concentrate.flow
             Next i3
         End If
-        FeedCOP = 0
-        For i3 = 1 To CurFeed.Solute.Count - 1
-            FeedCOP += CurFeed.Solute(i3).Concentration
-        Next i3
         Permeate.Rebalance("Element.perform_calculations")
         ' Add the permeate pressure back to turn net pressures into absolute ones.
         CurFeed.Pressure = CurFeed.Pressure + Permeate.Pressure
@@ -594,18 +544,6 @@ Public Class Element
         ' calculation.
         Concentrate.merge_streams(Concentrate, bypass_stream)
         perform_calculations = 0
-        FeedCOP = 0
-        For i3 = 1 To CurFeed.Solute.Count
-            FeedCOP += CurFeed.Solute(i3).Concentration
-        Next i3
-        FeedCOP = 0
-        For i3 = 1 To CurFeed.Solute.Count
-            FeedCOP += Concentrate.Solute(i3).Concentration
-        Next i3
-        FeedCOP = 0
-        For i3 = 1 To CurFeed.Solute.Count
-            FeedCOP += Permeate.Solute(i3).Concentration
-        Next i3
         Exit Function
 ErrorHandler:
         EH.colMsg.Add("*Exception in Element:perform_calculations: " & Err.Description)
