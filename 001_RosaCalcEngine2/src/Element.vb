@@ -15,6 +15,7 @@ Public Class Element
     Private CurFeed As New Stream("Element.CurFeed")
     Private mvarDPFlow As Double
     Private mvarDPConnector As Double
+    Private Const Vbase As Double = 0.0001261666
 
     Public Property Membrane() As Membrane
         Get
@@ -605,7 +606,6 @@ ErrorHandler:
         Dim actual_flux As Double
         Dim characteristic_diameter As Double
         Dim turbulence_factor As Double
-        Const Vbase As Double = 0.0001261666
         Dim dConc(Feed.Solute.Count) As Double
         Dim i3 As Short
         On Error GoTo ErrorHandler
@@ -692,7 +692,7 @@ ErrorHandler:
 
         Dim cross_velocity As Double
         Dim cross_flow As Double
-        Dim cross_flow_characteristic_diameter As Object
+        Dim cross_flow_characteristic_diameter As Double
         Dim Dp As Double
         Dim Re As Double
         With Construction
@@ -700,7 +700,7 @@ ErrorHandler:
             cross_flow = (CurFeed.flow - Permeate.flow / 2)
             cross_flow_characteristic_diameter = (2 * .Brine_Thickness)
             ' flow is the flow in a single feed channel area (two membrane leaves)
-            cross_velocity = cross_flow / (.Brine_Thickness * .Effective_Surface_Area / .Path_Length) * 0.0001261666
+            cross_velocity = cross_flow / (.Brine_Thickness * .Effective_Surface_Area / .Path_Length) * Vbase
             If cross_velocity > 0 Then
                 Re = cross_velocity * cross_flow_characteristic_diameter / CurFeed.kinematic_viscosity
                 Dp = 0.28962934199999996 * .Pressure_Drop_Coefficient _
@@ -739,7 +739,7 @@ ErrorHandler:
             ' flow is the flow in a single feed channel area (two membrane leaves)
             ' this number is in gpd except for the Vbase which gets it in gpm and converts the whole of it into feet/sec
             ' Re is the Reynolds number
-            cross_velocity = cross_flow / (.Brine_Thickness * .Effective_Surface_Area / .Path_Length) * 0.0001261666
+            cross_velocity = cross_flow / (.Brine_Thickness * .Effective_Surface_Area / .Path_Length) * Vbase
             PrintLine(LogFile, " flow=" & cross_flow)
             PrintLine(LogFile, " cross_flow=" & cross_velocity)
             If cross_velocity > 0 Then
@@ -772,7 +772,7 @@ ErrorHandler:
         Dim RoseMassTransCoeff As Double
 
         If FeedOsmoticPressure < 300 Then
-            RoseMassTransCoeff = 59.017941454202074
+            RoseMassTransCoeff = 1 / 0.016944
         Else
             RoseMassTransCoeff = (1 + (0.812 * (FeedOsmoticPressure - 300))) / (0.016944)
         End If
@@ -800,13 +800,13 @@ ErrorHandler:
         Dim Alpha As Double
         Dim delP As Double
         Dim TDS_perm As Double
-        Dim invAprime As Double = (1 / eMembrane.A_value) - 59.017941454202074
+        Dim invAprime As Double = (1 / eMembrane.A_value) - 1 / 0.016944
 
         ' Cfact is capped at 0, so compaction can only lower A.
         If FeedOsmoticPressure < 2000 Then
             TDS_perm = (1 - Math.Exp(-1400 / 392) + Math.Exp((FeedOsmoticPressure - 1400) / 392)) * invAprime
-            Ap = TDS_perm + 59.017941454202074
-            Dim PermeatePD As Object
+            Ap = TDS_perm + 1 / 0.016944
+            Dim PermeatePD As Double
             Dim DiffusionCoeff As Double
             Dim Cfact As Double
             If (eMembrane.PercentPolysulfoneSolids > 15) Then
@@ -861,15 +861,14 @@ ErrorHandler:
         Dim dFS_OsmoticPressure As Double
         Dim AvalPD As Double
         Dim offset As Double
-        Dim Cfact_minimum As Double
-        Dim temperature_factor_low As Double = 0.00042535
+        Dim delP_divisor As Double
+        Dim Cfact_slope As Double = 0.00042535
         Dim temperature_factor_high As Double = 0.00503
-        Dim temperature_factor_low_degc As Double = 0.01611
-        Cfact_minimum = 2
+        Dim temperature_factor_low As Double = 0.01611
+        delP_divisor = 2
 
         On Error GoTo ErrorHandler
 
-        Dim tds As Double
         Dim CorrectionTerm As Double
         Dim Alpha As Double
         Dim delP As Double
@@ -884,22 +883,20 @@ ErrorHandler:
         Else
             ' Switches the low-PSF constants and the limit divisor from 2 to 1.4.
             If bUse61Constants = False Then
-                temperature_factor_low = 0.00048355
+                Cfact_slope = 0.00048355
                 temperature_factor_high = 0.027
-                temperature_factor_low_degc = 0.0172
-                Cfact_minimum = 1.4
+                temperature_factor_low = 0.0172
+                delP_divisor = 1.4
             End If
-            Cfact = (-temperature_factor_low * (eMembrane.A_value * 60 * 24)) + 0.0000114
+            Cfact = (-Cfact_slope * (eMembrane.A_value * 60 * 24)) + 0.0000114
             If Cfact > 0 Then Cfact = 0
         End If
         ' Compaction effect
-        tds = CurFeed.temperature
-        ' tds holds the feed temperature here. Above and below 25 °C, different slopes scale
-        ' Cfact.
-        If tds > 25 Then
-            Cfact = (1 + (temperature_factor_high * (tds - 25))) * Cfact
+        ' Above and below 25 °C, different slopes scale Cfact.
+        If CurFeed.temperature > 25 Then
+            Cfact = (1 + (temperature_factor_high * (CurFeed.temperature - 25))) * Cfact
         Else
-            Cfact = (1 + (temperature_factor_low_degc * (tds - 25))) * Cfact
+            Cfact = (1 + (temperature_factor_low * (CurFeed.temperature - 25))) * Cfact
         End If
         If Cfact = 0 Then
             AvalPD = eMembrane.A_value
@@ -907,7 +904,7 @@ ErrorHandler:
             ' For example, A = 0.0001 (0.144 per day) with the 1.4 constants at 25 °C gives Cfact
             ' ≈ −5.823e-5 and delP ≈ 1766. At 200 this gives AvalPD ≈ (−0.01165+0.144)/1440 ≈
             ' 9.19e-5.
-            delP = -(1440 * eMembrane.A_value) / (Cfact_minimum * Cfact)
+            delP = -(1440 * eMembrane.A_value) / (delP_divisor * Cfact)
             If delP > AppliedPressure Then
                 AvalPD = ((Cfact * AppliedPressure) + (1440 * eMembrane.A_value)) / 60 / 24
             Else
@@ -930,8 +927,7 @@ ErrorHandler:
                 ' The fifth character of the stage name is read as a stage number. Above 1, the
                 ' key uses the first four characters plus that number minus one, so the preceding
                 ' stage's value is reused. A non-digit raises.
-                Dim rawAval As String = sCurrentStage.Chars(4)
-                iStageNum = CInt(rawAval)
+                iStageNum = CInt(sCurrentStage.Substring(4, 1))
                 If iStageNum > 1 Then
                     iStageNum = iStageNum - 1
                     sKey = sCurrentStage.Substring(0, 4)
@@ -942,10 +938,10 @@ ErrorHandler:
             AvalPD = colAvals(sKey)
         End If
         If AppliedPressure > 800 Then
-            dFS_OsmoticPressure = 0.00042952781370651067
+            dFS_OsmoticPressure = 1 / (1 / 0.016944 + (0.0035455 * 800 * 800))
         Else
             ' old method
-            dFS_OsmoticPressure = 1 / (59.017941454202074 + (0.0035455 * AppliedPressure * AppliedPressure))
+            dFS_OsmoticPressure = 1 / (1 / 0.016944 + (0.0035455 * AppliedPressure * AppliedPressure))
         End If
         ' The offset carries the compacted (or stored) AvalPD into the osmotic-pressure-dependent
         ' value.
@@ -989,17 +985,15 @@ ErrorHandler:
     ''' Permeate-side coefficient, linear in pressure. For example, low-PSF at 200 gives 97.17 + 8.5
     ''' = 105.67.
     ''' </summary>
-    Private Function StandardPermeatePD(ByRef AppliedPressure)
+    Private Function StandardPermeatePD(ByRef AppliedPressure As Double) As Double
         'regression results on 1000 old FTs for spiral oxidized and non-oxidized membrane
         On Error GoTo ErrorHandler
 
-        Dim effectivePD As Double
         If eMembrane.PercentPolysulfoneSolids > 15 Then
-            effectivePD = 25.99 + 0.075 * AppliedPressure
+            StandardPermeatePD = 25.99 + 0.075 * AppliedPressure
         Else
-            effectivePD = 97.17 + 0.0425 * AppliedPressure
+            StandardPermeatePD = 97.17 + 0.0425 * AppliedPressure
         End If
-        StandardPermeatePD = effectivePD
         Exit Function
 ErrorHandler:
         EH.colMsg.Add("*Exception in Element:StandardPermeatePD: " & Err.Description)
