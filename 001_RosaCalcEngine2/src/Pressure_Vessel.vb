@@ -66,7 +66,7 @@ Public Class Pressure_Vessel
         'surface area and path length
         'for permeate splitting for
         'CRL calculation
-        Dim udt As ElementType
+        Dim SplitType As ElementType
 
         'If the users permeate pressure is being
         'used, this routine is never called
@@ -80,20 +80,18 @@ Public Class Pressure_Vessel
             ' 1's dimensions back to whichever element was split.
             dOriginalEffSurfaceArea = Me.Element.Item(1).ElementType.Effective_Surface_Area
 
-            udt = Me.Element.Item(nElementWhichSplitOccurs).ElementType
-            udt.Effective_Surface_Area = udt.Effective_Surface_Area * dElementSplitPercent
-            udt = Me.Element.Item(nElementWhichSplitOccurs).ElementType
-            udt.Path_Length = udt.Path_Length * dElementSplitPercent
+            SplitType = Me.Element.Item(nElementWhichSplitOccurs).ElementType
+            SplitType.Effective_Surface_Area = SplitType.Effective_Surface_Area * dElementSplitPercent
+            SplitType.Path_Length = SplitType.Path_Length * dElementSplitPercent
 
             bModifyP1S1 = True
         End If
         ' P1 S2 always scales element 1 by the complement fraction and saves nothing. It reuses
         ' the originals recorded during P1 S1.
         If sCurrentStage = "P1 S2" Then
-            udt = Me.Element.Item(1).ElementType
-            udt.Effective_Surface_Area = udt.Effective_Surface_Area * (1 - dElementSplitPercent)
-            udt = Me.Element.Item(1).ElementType
-            udt.Path_Length = udt.Path_Length * (1 - dElementSplitPercent)
+            SplitType = Me.Element.Item(1).ElementType
+            SplitType.Effective_Surface_Area = SplitType.Effective_Surface_Area * (1 - dElementSplitPercent)
+            SplitType.Path_Length = SplitType.Path_Length * (1 - dElementSplitPercent)
 
             bModifyP1S2 = True
         End If
@@ -131,7 +129,6 @@ Public Class Pressure_Vessel
         Dim i As Integer
         Dim p As Integer
         Dim RC As Short
-        Dim erc As Short
         Dim PermPressure As Double
         Dim PrevPressure As Double
         Dim OnForward As Boolean
@@ -267,10 +264,9 @@ Public Class Pressure_Vessel
             If RC <> 0 And RC <> 3 And RC <> 4 Then
                 ' Codes 3 and 4 from a later element do not stop the loop, and that element's
                 ' permeate is still merged.
-                erc = RC
                 If RC <> 3 And RC <> 4 Then
                     Me.mvarPermeate_Stream.Pressure = PermPressure
-                    perform_calculations = erc
+                    perform_calculations = RC
                     Exit Function
                 End If
             End If
