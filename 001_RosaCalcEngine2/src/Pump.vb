@@ -47,8 +47,6 @@ Public Class Pump
     ''' </summary>
     Default Public ReadOnly Property BoostPressure(ByVal ComplexCalc As Boolean, ByVal dSplitFlow As Double, ByVal sFrom As String) As Double
         Get
-            Dim InitMaxPress As Double = 1.6
-
             On Error GoTo ErrHandler
             Iteration = Iteration + 1
             Dim g As Short

@@ -97,12 +97,10 @@ Public Class ROSystem
 
     Public Sub DoCalc()
         On Error GoTo ErrHandler
-        Dim CalcOrderUDT As CalcUnit
+        Dim CalcOrderUnit As CalcUnit
         Dim Cobject
         Dim Converged As Boolean
         Dim RC As Short, CumIt As Short, g As Short, n As Short
-
-        Dim objStr As String
 
         Dim TimeAtStart As Single
         Dim TimeAtEnd As Single
@@ -120,24 +118,23 @@ Public Class ROSystem
         ' CumIt counts backward jumps, not units visited, and 2000 caps those jumps.
         While g <= mvarCalcOrder.Count And CumIt < 2000
 
-            CalcOrderUDT = mvarCalcOrder.Item(g)
-            Cobject = CalcOrderUDT.Cobject
+            CalcOrderUnit = mvarCalcOrder.Item(g)
+            Cobject = CalcOrderUnit.Cobject
 
             If Not bReadOnly Then
                 PrintLine(LogFile, g & "->" & TypeName(Cobject))
             End If
 
-            objStr = TypeName(Cobject)
-            Select Case objStr
+            Select Case TypeName(Cobject)
                 Case "Stream"
                     'Determine if total flow is being calculated by 2 streams
-                    For n = 1 To CalcOrderUDT.BeginCount
+                    For n = 1 To CalcOrderUnit.BeginCount
                         ' Each Stream entry lists calc-order indices of loop units. The first unit
                         ' not closed sets g one below its index, so the g = g + 1 below resumes
                         ' exactly at that unit. Reading LoopClosed can change the unit's state, as
                         ' Pump's does.
-                        If Not mvarCalcOrder.Item(CalcOrderUDT.Item(n)).Cobject.LoopClosed Then
-                            g = CalcOrderUDT.Item(n) - 1
+                        If Not mvarCalcOrder.Item(CalcOrderUnit.Item(n)).Cobject.LoopClosed Then
+                            g = CalcOrderUnit.Item(n) - 1
                             CumIt = CumIt + 1
                             nCurrentIteration = CumIt
                             If Not bReadOnly Then
