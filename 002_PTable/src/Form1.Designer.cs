@@ -1,5 +1,4 @@
 using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 using System.Diagnostics;
 using System.Drawing;
 using System.Windows.Forms;
@@ -373,7 +372,7 @@ namespace PTable
 			this.mfalink.BackColor = System.Drawing.SystemColors.Control;
 			this.mfalink.Cursor = System.Windows.Forms.Cursors.Default;
 			this.mfalink.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.mfalink.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(178));
+			this.mfalink.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(178)));
 			this.mfalink.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.mfalink.Location = new System.Drawing.Point(851, 2);
 			this.mfalink.Name = "mfalink";
@@ -391,7 +390,7 @@ namespace PTable
 			this.Button1.BackColor = System.Drawing.SystemColors.Control;
 			this.Button1.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Button1.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(178));
+			this.Button1.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(178)));
 			this.Button1.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Button1.Location = new System.Drawing.Point(731, 43);
 			this.Button1.Name = "Button1";
@@ -410,7 +409,7 @@ namespace PTable
 			this.Button2.BackColor = System.Drawing.SystemColors.Control;
 			this.Button2.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Button2.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(178));
+			this.Button2.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(178)));
 			this.Button2.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Button2.Location = new System.Drawing.Point(788, 43);
 			this.Button2.Name = "Button2";
@@ -429,7 +428,7 @@ namespace PTable
 			this.Button3.BackColor = System.Drawing.SystemColors.Control;
 			this.Button3.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Button3.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Button3.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(178));
+			this.Button3.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(178)));
 			this.Button3.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Button3.Location = new System.Drawing.Point(857, 43);
 			this.Button3.Name = "Button3";
@@ -447,7 +446,7 @@ namespace PTable
 			this.Command1.BackColor = System.Drawing.Color.Red;
 			this.Command1.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command1.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command1.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command1.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command1.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command1.Location = new System.Drawing.Point(1, 66);
 			this.Command1.Name = "Command1";
@@ -463,7 +462,7 @@ namespace PTable
 			this.Command2.BackColor = System.Drawing.Color.Cyan;
 			this.Command2.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command2.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command2.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command2.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command2.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command2.Location = new System.Drawing.Point(1, 111);
 			this.Command2.Name = "Command2";
@@ -479,7 +478,7 @@ namespace PTable
 			this.Command3.BackColor = System.Drawing.Color.Cyan;
 			this.Command3.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command3.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command3.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command3.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command3.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command3.Location = new System.Drawing.Point(1, 156);
 			this.Command3.Name = "Command3";
@@ -495,7 +494,7 @@ namespace PTable
 			this.Command4.BackColor = System.Drawing.Color.Cyan;
 			this.Command4.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command4.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command4.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command4.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command4.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command4.Location = new System.Drawing.Point(1, 201);
 			this.Command4.Name = "Command4";
@@ -511,7 +510,7 @@ namespace PTable
 			this.Command5.BackColor = System.Drawing.Color.Cyan;
 			this.Command5.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command5.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command5.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command5.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command5.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command5.Location = new System.Drawing.Point(1, 246);
 			this.Command5.Name = "Command5";
@@ -527,7 +526,7 @@ namespace PTable
 			this.Command6.BackColor = System.Drawing.Color.Cyan;
 			this.Command6.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command6.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command6.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command6.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command6.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command6.Location = new System.Drawing.Point(1, 291);
 			this.Command6.Name = "Command6";
@@ -543,7 +542,7 @@ namespace PTable
 			this.Command7.BackColor = System.Drawing.Color.Cyan;
 			this.Command7.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command7.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command7.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command7.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command7.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command7.Location = new System.Drawing.Point(1, 336);
 			this.Command7.Name = "Command7";
@@ -559,7 +558,7 @@ namespace PTable
 			this.Command8.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command8.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command8.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command8.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command8.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command8.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command8.Location = new System.Drawing.Point(56, 111);
 			this.Command8.Name = "Command8";
@@ -575,7 +574,7 @@ namespace PTable
 			this.Command9.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command9.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command9.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command9.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command9.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command9.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command9.Location = new System.Drawing.Point(56, 156);
 			this.Command9.Name = "Command9";
@@ -591,7 +590,7 @@ namespace PTable
 			this.Command10.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command10.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command10.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command10.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command10.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command10.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command10.Location = new System.Drawing.Point(56, 201);
 			this.Command10.Name = "Command10";
@@ -607,7 +606,7 @@ namespace PTable
 			this.Command11.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command11.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command11.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command11.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command11.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command11.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command11.Location = new System.Drawing.Point(56, 246);
 			this.Command11.Name = "Command11";
@@ -623,7 +622,7 @@ namespace PTable
 			this.Command12.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command12.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command12.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command12.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command12.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command12.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command12.Location = new System.Drawing.Point(56, 291);
 			this.Command12.Name = "Command12";
@@ -639,7 +638,7 @@ namespace PTable
 			this.Command13.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command13.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command13.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command13.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command13.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command13.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command13.Location = new System.Drawing.Point(56, 336);
 			this.Command13.Name = "Command13";
@@ -655,7 +654,7 @@ namespace PTable
 			this.Command14.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command14.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command14.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command14.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command14.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command14.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command14.Location = new System.Drawing.Point(111, 201);
 			this.Command14.Name = "Command14";
@@ -671,7 +670,7 @@ namespace PTable
 			this.Command15.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command15.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command15.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command15.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command15.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command15.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command15.Location = new System.Drawing.Point(165, 201);
 			this.Command15.Name = "Command15";
@@ -687,7 +686,7 @@ namespace PTable
 			this.Command16.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command16.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command16.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command16.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command16.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command16.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command16.Location = new System.Drawing.Point(219, 201);
 			this.Command16.Name = "Command16";
@@ -703,7 +702,7 @@ namespace PTable
 			this.Command17.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command17.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command17.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command17.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command17.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command17.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command17.Location = new System.Drawing.Point(273, 201);
 			this.Command17.Name = "Command17";
@@ -719,7 +718,7 @@ namespace PTable
 			this.Command18.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command18.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command18.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command18.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command18.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command18.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command18.Location = new System.Drawing.Point(327, 201);
 			this.Command18.Name = "Command18";
@@ -735,7 +734,7 @@ namespace PTable
 			this.Command19.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command19.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command19.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command19.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command19.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command19.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command19.Location = new System.Drawing.Point(111, 246);
 			this.Command19.Name = "Command19";
@@ -751,7 +750,7 @@ namespace PTable
 			this.Command20.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command20.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command20.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command20.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command20.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command20.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command20.Location = new System.Drawing.Point(165, 246);
 			this.Command20.Name = "Command20";
@@ -767,7 +766,7 @@ namespace PTable
 			this.Command21.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command21.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command21.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command21.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command21.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command21.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command21.Location = new System.Drawing.Point(219, 246);
 			this.Command21.Name = "Command21";
@@ -783,7 +782,7 @@ namespace PTable
 			this.Command22.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command22.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command22.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command22.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command22.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command22.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command22.Location = new System.Drawing.Point(273, 246);
 			this.Command22.Name = "Command22";
@@ -799,7 +798,7 @@ namespace PTable
 			this.Command23.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command23.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command23.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command23.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command23.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command23.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command23.Location = new System.Drawing.Point(327, 246);
 			this.Command23.Name = "Command23";
@@ -815,7 +814,7 @@ namespace PTable
 			this.Command24.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command24.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command24.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command24.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command24.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command24.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command24.Location = new System.Drawing.Point(165, 291);
 			this.Command24.Name = "Command24";
@@ -831,7 +830,7 @@ namespace PTable
 			this.Command25.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command25.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command25.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command25.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command25.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command25.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command25.Location = new System.Drawing.Point(219, 291);
 			this.Command25.Name = "Command25";
@@ -847,7 +846,7 @@ namespace PTable
 			this.Command26.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command26.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command26.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command26.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command26.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command26.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command26.Location = new System.Drawing.Point(273, 291);
 			this.Command26.Name = "Command26";
@@ -863,7 +862,7 @@ namespace PTable
 			this.Command27.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command27.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command27.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command27.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command27.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command27.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command27.Location = new System.Drawing.Point(327, 291);
 			this.Command27.Name = "Command27";
@@ -879,7 +878,7 @@ namespace PTable
 			this.Command28.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command28.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command28.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command28.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command28.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command28.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command28.Location = new System.Drawing.Point(165, 336);
 			this.Command28.Name = "Command28";
@@ -895,7 +894,7 @@ namespace PTable
 			this.Command29.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command29.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command29.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command29.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command29.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command29.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command29.Location = new System.Drawing.Point(219, 336);
 			this.Command29.Name = "Command29";
@@ -911,7 +910,7 @@ namespace PTable
 			this.Command30.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command30.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command30.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command30.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command30.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command30.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command30.Location = new System.Drawing.Point(273, 336);
 			this.Command30.Name = "Command30";
@@ -927,7 +926,7 @@ namespace PTable
 			this.Command31.BackColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Command31.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command31.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command31.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command31.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command31.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command31.Location = new System.Drawing.Point(327, 336);
 			this.Command31.Name = "Command31";
@@ -943,7 +942,7 @@ namespace PTable
 			this.Command32.BackColor = System.Drawing.Color.Yellow;
 			this.Command32.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command32.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command32.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command32.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command32.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command32.Location = new System.Drawing.Point(382, 201);
 			this.Command32.Name = "Command32";
@@ -959,7 +958,7 @@ namespace PTable
 			this.Command33.BackColor = System.Drawing.Color.Yellow;
 			this.Command33.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command33.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command33.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command33.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command33.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command33.Location = new System.Drawing.Point(436, 201);
 			this.Command33.Name = "Command33";
@@ -975,7 +974,7 @@ namespace PTable
 			this.Command34.BackColor = System.Drawing.Color.Yellow;
 			this.Command34.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command34.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command34.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command34.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command34.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command34.Location = new System.Drawing.Point(490, 201);
 			this.Command34.Name = "Command34";
@@ -991,7 +990,7 @@ namespace PTable
 			this.Command35.BackColor = System.Drawing.Color.Yellow;
 			this.Command35.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command35.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command35.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command35.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command35.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command35.Location = new System.Drawing.Point(544, 201);
 			this.Command35.Name = "Command35";
@@ -1007,7 +1006,7 @@ namespace PTable
 			this.Command36.BackColor = System.Drawing.Color.Yellow;
 			this.Command36.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command36.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command36.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command36.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command36.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command36.Location = new System.Drawing.Point(598, 201);
 			this.Command36.Name = "Command36";
@@ -1023,7 +1022,7 @@ namespace PTable
 			this.Command37.BackColor = System.Drawing.Color.Yellow;
 			this.Command37.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command37.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command37.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command37.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command37.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command37.Location = new System.Drawing.Point(382, 246);
 			this.Command37.Name = "Command37";
@@ -1039,7 +1038,7 @@ namespace PTable
 			this.Command38.BackColor = System.Drawing.Color.Yellow;
 			this.Command38.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command38.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command38.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command38.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command38.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command38.Location = new System.Drawing.Point(436, 246);
 			this.Command38.Name = "Command38";
@@ -1055,7 +1054,7 @@ namespace PTable
 			this.Command39.BackColor = System.Drawing.Color.Yellow;
 			this.Command39.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command39.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command39.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command39.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command39.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command39.Location = new System.Drawing.Point(490, 246);
 			this.Command39.Name = "Command39";
@@ -1071,7 +1070,7 @@ namespace PTable
 			this.Command40.BackColor = System.Drawing.Color.Yellow;
 			this.Command40.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command40.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command40.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command40.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command40.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command40.Location = new System.Drawing.Point(544, 246);
 			this.Command40.Name = "Command40";
@@ -1087,7 +1086,7 @@ namespace PTable
 			this.Command41.BackColor = System.Drawing.Color.Yellow;
 			this.Command41.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command41.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command41.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command41.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command41.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command41.Location = new System.Drawing.Point(598, 246);
 			this.Command41.Name = "Command41";
@@ -1103,7 +1102,7 @@ namespace PTable
 			this.Command42.BackColor = System.Drawing.Color.Yellow;
 			this.Command42.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command42.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command42.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command42.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command42.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command42.Location = new System.Drawing.Point(382, 291);
 			this.Command42.Name = "Command42";
@@ -1119,7 +1118,7 @@ namespace PTable
 			this.Command43.BackColor = System.Drawing.Color.Yellow;
 			this.Command43.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command43.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command43.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command43.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command43.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command43.Location = new System.Drawing.Point(436, 291);
 			this.Command43.Name = "Command43";
@@ -1135,7 +1134,7 @@ namespace PTable
 			this.Command44.BackColor = System.Drawing.Color.Yellow;
 			this.Command44.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command44.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command44.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command44.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command44.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command44.Location = new System.Drawing.Point(490, 291);
 			this.Command44.Name = "Command44";
@@ -1151,7 +1150,7 @@ namespace PTable
 			this.Command45.BackColor = System.Drawing.Color.Yellow;
 			this.Command45.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command45.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command45.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command45.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command45.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command45.Location = new System.Drawing.Point(544, 291);
 			this.Command45.Name = "Command45";
@@ -1167,7 +1166,7 @@ namespace PTable
 			this.Command46.BackColor = System.Drawing.Color.Yellow;
 			this.Command46.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command46.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command46.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command46.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command46.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command46.Location = new System.Drawing.Point(598, 291);
 			this.Command46.Name = "Command46";
@@ -1183,7 +1182,7 @@ namespace PTable
 			this.Command47.BackColor = System.Drawing.Color.Yellow;
 			this.Command47.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command47.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command47.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command47.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command47.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command47.Location = new System.Drawing.Point(382, 336);
 			this.Command47.Name = "Command47";
@@ -1199,7 +1198,7 @@ namespace PTable
 			this.Command48.BackColor = System.Drawing.Color.Yellow;
 			this.Command48.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command48.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command48.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command48.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command48.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command48.Location = new System.Drawing.Point(436, 336);
 			this.Command48.Name = "Command48";
@@ -1215,7 +1214,7 @@ namespace PTable
 			this.Command49.BackColor = System.Drawing.Color.Yellow;
 			this.Command49.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command49.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command49.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command49.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command49.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command49.Location = new System.Drawing.Point(490, 336);
 			this.Command49.Name = "Command49";
@@ -1231,7 +1230,7 @@ namespace PTable
 			this.Command50.BackColor = System.Drawing.Color.Yellow;
 			this.Command50.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command50.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command50.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command50.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command50.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command50.Location = new System.Drawing.Point(544, 336);
 			this.Command50.Name = "Command50";
@@ -1247,7 +1246,7 @@ namespace PTable
 			this.Command51.BackColor = System.Drawing.Color.Yellow;
 			this.Command51.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command51.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command51.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command51.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command51.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command51.Location = new System.Drawing.Point(598, 336);
 			this.Command51.Name = "Command51";
@@ -1263,7 +1262,7 @@ namespace PTable
 			this.Command52.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			this.Command52.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command52.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command52.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command52.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command52.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command52.Location = new System.Drawing.Point(653, 111);
 			this.Command52.Name = "Command52";
@@ -1279,7 +1278,7 @@ namespace PTable
 			this.Command53.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			this.Command53.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command53.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command53.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command53.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command53.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command53.Location = new System.Drawing.Point(653, 156);
 			this.Command53.Name = "Command53";
@@ -1295,7 +1294,7 @@ namespace PTable
 			this.Command54.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			this.Command54.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command54.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command54.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command54.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command54.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command54.Location = new System.Drawing.Point(653, 201);
 			this.Command54.Name = "Command54";
@@ -1311,7 +1310,7 @@ namespace PTable
 			this.Command55.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			this.Command55.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command55.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command55.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command55.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command55.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command55.Location = new System.Drawing.Point(653, 246);
 			this.Command55.Name = "Command55";
@@ -1327,7 +1326,7 @@ namespace PTable
 			this.Command56.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			this.Command56.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command56.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command56.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command56.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command56.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command56.Location = new System.Drawing.Point(653, 291);
 			this.Command56.Name = "Command56";
@@ -1343,7 +1342,7 @@ namespace PTable
 			this.Command57.BackColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			this.Command57.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command57.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command57.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command57.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command57.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command57.Location = new System.Drawing.Point(653, 336);
 			this.Command57.Name = "Command57";
@@ -1359,7 +1358,7 @@ namespace PTable
 			this.Command58.BackColor = System.Drawing.Color.Green;
 			this.Command58.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command58.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command58.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command58.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command58.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command58.Location = new System.Drawing.Point(708, 111);
 			this.Command58.Name = "Command58";
@@ -1375,7 +1374,7 @@ namespace PTable
 			this.Command59.BackColor = System.Drawing.Color.Green;
 			this.Command59.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command59.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command59.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command59.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command59.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command59.Location = new System.Drawing.Point(708, 156);
 			this.Command59.Name = "Command59";
@@ -1391,7 +1390,7 @@ namespace PTable
 			this.Command60.BackColor = System.Drawing.Color.Green;
 			this.Command60.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command60.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command60.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command60.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command60.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command60.Location = new System.Drawing.Point(708, 201);
 			this.Command60.Name = "Command60";
@@ -1407,7 +1406,7 @@ namespace PTable
 			this.Command61.BackColor = System.Drawing.Color.Green;
 			this.Command61.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command61.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command61.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command61.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command61.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command61.Location = new System.Drawing.Point(708, 246);
 			this.Command61.Name = "Command61";
@@ -1423,7 +1422,7 @@ namespace PTable
 			this.Command62.BackColor = System.Drawing.Color.Green;
 			this.Command62.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command62.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command62.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command62.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command62.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command62.Location = new System.Drawing.Point(708, 291);
 			this.Command62.Name = "Command62";
@@ -1439,7 +1438,7 @@ namespace PTable
 			this.Command63.BackColor = System.Drawing.Color.Green;
 			this.Command63.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command63.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command63.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command63.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command63.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command63.Location = new System.Drawing.Point(708, 336);
 			this.Command63.Name = "Command63";
@@ -1455,7 +1454,7 @@ namespace PTable
 			this.Command64.BackColor = System.Drawing.Color.FromArgb(255, 192, 192);
 			this.Command64.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command64.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command64.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command64.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command64.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command64.Location = new System.Drawing.Point(763, 111);
 			this.Command64.Name = "Command64";
@@ -1471,7 +1470,7 @@ namespace PTable
 			this.Command65.BackColor = System.Drawing.Color.FromArgb(255, 192, 192);
 			this.Command65.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command65.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command65.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command65.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command65.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command65.Location = new System.Drawing.Point(763, 156);
 			this.Command65.Name = "Command65";
@@ -1487,7 +1486,7 @@ namespace PTable
 			this.Command66.BackColor = System.Drawing.Color.FromArgb(255, 192, 192);
 			this.Command66.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command66.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command66.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command66.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command66.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command66.Location = new System.Drawing.Point(763, 201);
 			this.Command66.Name = "Command66";
@@ -1503,7 +1502,7 @@ namespace PTable
 			this.Command67.BackColor = System.Drawing.Color.FromArgb(255, 192, 192);
 			this.Command67.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command67.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command67.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command67.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command67.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command67.Location = new System.Drawing.Point(763, 246);
 			this.Command67.Name = "Command67";
@@ -1519,7 +1518,7 @@ namespace PTable
 			this.Command68.BackColor = System.Drawing.Color.FromArgb(255, 192, 192);
 			this.Command68.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command68.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command68.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command68.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command68.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command68.Location = new System.Drawing.Point(763, 291);
 			this.Command68.Name = "Command68";
@@ -1535,7 +1534,7 @@ namespace PTable
 			this.Command69.BackColor = System.Drawing.Color.FromArgb(255, 192, 192);
 			this.Command69.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command69.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command69.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command69.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command69.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command69.Location = new System.Drawing.Point(763, 336);
 			this.Command69.Name = "Command69";
@@ -1551,7 +1550,7 @@ namespace PTable
 			this.Command70.BackColor = System.Drawing.Color.FromArgb(255, 224, 192);
 			this.Command70.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command70.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command70.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command70.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command70.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command70.Location = new System.Drawing.Point(818, 111);
 			this.Command70.Name = "Command70";
@@ -1567,7 +1566,7 @@ namespace PTable
 			this.Command71.BackColor = System.Drawing.Color.FromArgb(255, 224, 192);
 			this.Command71.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command71.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command71.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command71.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command71.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command71.Location = new System.Drawing.Point(818, 156);
 			this.Command71.Name = "Command71";
@@ -1583,7 +1582,7 @@ namespace PTable
 			this.Command72.BackColor = System.Drawing.Color.FromArgb(255, 224, 192);
 			this.Command72.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command72.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command72.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command72.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command72.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command72.Location = new System.Drawing.Point(818, 201);
 			this.Command72.Name = "Command72";
@@ -1599,7 +1598,7 @@ namespace PTable
 			this.Command73.BackColor = System.Drawing.Color.FromArgb(255, 224, 192);
 			this.Command73.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command73.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command73.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command73.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command73.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command73.Location = new System.Drawing.Point(818, 246);
 			this.Command73.Name = "Command73";
@@ -1615,7 +1614,7 @@ namespace PTable
 			this.Command74.BackColor = System.Drawing.Color.FromArgb(255, 224, 192);
 			this.Command74.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command74.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command74.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command74.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command74.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command74.Location = new System.Drawing.Point(818, 291);
 			this.Command74.Name = "Command74";
@@ -1631,7 +1630,7 @@ namespace PTable
 			this.Command75.BackColor = System.Drawing.Color.FromArgb(255, 224, 192);
 			this.Command75.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command75.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command75.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command75.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command75.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command75.Location = new System.Drawing.Point(818, 336);
 			this.Command75.Name = "Command75";
@@ -1647,7 +1646,7 @@ namespace PTable
 			this.Command76.BackColor = System.Drawing.Color.FromArgb(128, 128, 128);
 			this.Command76.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command76.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command76.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command76.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command76.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command76.Location = new System.Drawing.Point(873, 111);
 			this.Command76.Name = "Command76";
@@ -1663,7 +1662,7 @@ namespace PTable
 			this.Command77.BackColor = System.Drawing.Color.FromArgb(128, 128, 128);
 			this.Command77.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command77.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command77.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command77.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command77.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command77.Location = new System.Drawing.Point(873, 156);
 			this.Command77.Name = "Command77";
@@ -1679,7 +1678,7 @@ namespace PTable
 			this.Command78.BackColor = System.Drawing.Color.FromArgb(128, 128, 128);
 			this.Command78.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command78.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command78.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command78.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command78.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command78.Location = new System.Drawing.Point(873, 201);
 			this.Command78.Name = "Command78";
@@ -1695,7 +1694,7 @@ namespace PTable
 			this.Command79.BackColor = System.Drawing.Color.FromArgb(128, 128, 128);
 			this.Command79.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command79.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command79.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command79.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command79.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command79.Location = new System.Drawing.Point(873, 246);
 			this.Command79.Name = "Command79";
@@ -1711,7 +1710,7 @@ namespace PTable
 			this.Command80.BackColor = System.Drawing.Color.FromArgb(128, 128, 128);
 			this.Command80.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command80.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command80.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command80.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command80.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command80.Location = new System.Drawing.Point(873, 291);
 			this.Command80.Name = "Command80";
@@ -1727,7 +1726,7 @@ namespace PTable
 			this.Command81.BackColor = System.Drawing.Color.FromArgb(128, 128, 128);
 			this.Command81.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command81.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command81.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command81.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command81.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command81.Location = new System.Drawing.Point(873, 336);
 			this.Command81.Name = "Command81";
@@ -1743,7 +1742,7 @@ namespace PTable
 			this.Command82.BackColor = System.Drawing.Color.Red;
 			this.Command82.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command82.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command82.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command82.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command82.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command82.Location = new System.Drawing.Point(928, 66);
 			this.Command82.Name = "Command82";
@@ -1759,7 +1758,7 @@ namespace PTable
 			this.Command83.BackColor = System.Drawing.Color.Red;
 			this.Command83.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command83.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command83.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command83.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command83.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command83.Location = new System.Drawing.Point(928, 111);
 			this.Command83.Name = "Command83";
@@ -1775,7 +1774,7 @@ namespace PTable
 			this.Command84.BackColor = System.Drawing.Color.Red;
 			this.Command84.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command84.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command84.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command84.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command84.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command84.Location = new System.Drawing.Point(928, 156);
 			this.Command84.Name = "Command84";
@@ -1791,7 +1790,7 @@ namespace PTable
 			this.Command85.BackColor = System.Drawing.Color.Red;
 			this.Command85.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command85.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command85.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command85.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command85.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command85.Location = new System.Drawing.Point(928, 201);
 			this.Command85.Name = "Command85";
@@ -1807,7 +1806,7 @@ namespace PTable
 			this.Command86.BackColor = System.Drawing.Color.Red;
 			this.Command86.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command86.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command86.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command86.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command86.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command86.Location = new System.Drawing.Point(928, 246);
 			this.Command86.Name = "Command86";
@@ -1823,7 +1822,7 @@ namespace PTable
 			this.Command87.BackColor = System.Drawing.Color.Red;
 			this.Command87.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command87.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command87.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command87.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command87.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command87.Location = new System.Drawing.Point(928, 291);
 			this.Command87.Name = "Command87";
@@ -1839,7 +1838,7 @@ namespace PTable
 			this.Command88.BackColor = System.Drawing.Color.Red;
 			this.Command88.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command88.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command88.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command88.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command88.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command88.Location = new System.Drawing.Point(928, 336);
 			this.Command88.Name = "Command88";
@@ -1855,7 +1854,7 @@ namespace PTable
 			this.Command89.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command89.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command89.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command89.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command89.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command89.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command89.Location = new System.Drawing.Point(116, 382);
 			this.Command89.Name = "Command89";
@@ -1871,7 +1870,7 @@ namespace PTable
 			this.Command90.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command90.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command90.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command90.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command90.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command90.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command90.Location = new System.Drawing.Point(170, 382);
 			this.Command90.Name = "Command90";
@@ -1887,7 +1886,7 @@ namespace PTable
 			this.Command91.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command91.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command91.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command91.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command91.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command91.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command91.Location = new System.Drawing.Point(224, 382);
 			this.Command91.Name = "Command91";
@@ -1903,7 +1902,7 @@ namespace PTable
 			this.Command92.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command92.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command92.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command92.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command92.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command92.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command92.Location = new System.Drawing.Point(278, 382);
 			this.Command92.Name = "Command92";
@@ -1919,7 +1918,7 @@ namespace PTable
 			this.Command93.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command93.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command93.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command93.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command93.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command93.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command93.Location = new System.Drawing.Point(332, 382);
 			this.Command93.Name = "Command93";
@@ -1935,7 +1934,7 @@ namespace PTable
 			this.Command94.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command94.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command94.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command94.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command94.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command94.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command94.Location = new System.Drawing.Point(386, 382);
 			this.Command94.Name = "Command94";
@@ -1951,7 +1950,7 @@ namespace PTable
 			this.Command95.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command95.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command95.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command95.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command95.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command95.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command95.Location = new System.Drawing.Point(440, 382);
 			this.Command95.Name = "Command95";
@@ -1967,7 +1966,7 @@ namespace PTable
 			this.Command96.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command96.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command96.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command96.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command96.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command96.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command96.Location = new System.Drawing.Point(494, 382);
 			this.Command96.Name = "Command96";
@@ -1983,7 +1982,7 @@ namespace PTable
 			this.Command97.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command97.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command97.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command97.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command97.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command97.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command97.Location = new System.Drawing.Point(548, 382);
 			this.Command97.Name = "Command97";
@@ -1999,7 +1998,7 @@ namespace PTable
 			this.Command98.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command98.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command98.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command98.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command98.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command98.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command98.Location = new System.Drawing.Point(602, 382);
 			this.Command98.Name = "Command98";
@@ -2015,7 +2014,7 @@ namespace PTable
 			this.Command99.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command99.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command99.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command99.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command99.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command99.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command99.Location = new System.Drawing.Point(656, 382);
 			this.Command99.Name = "Command99";
@@ -2031,7 +2030,7 @@ namespace PTable
 			this.Command100.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command100.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command100.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command100.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command100.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command100.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command100.Location = new System.Drawing.Point(710, 382);
 			this.Command100.Name = "Command100";
@@ -2047,7 +2046,7 @@ namespace PTable
 			this.Command101.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command101.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command101.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command101.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command101.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command101.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command101.Location = new System.Drawing.Point(764, 382);
 			this.Command101.Name = "Command101";
@@ -2063,7 +2062,7 @@ namespace PTable
 			this.Command102.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command102.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command102.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command102.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command102.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command102.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command102.Location = new System.Drawing.Point(818, 382);
 			this.Command102.Name = "Command102";
@@ -2079,7 +2078,7 @@ namespace PTable
 			this.Command103.BackColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Command103.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command103.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command103.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command103.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command103.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command103.Location = new System.Drawing.Point(872, 382);
 			this.Command103.Name = "Command103";
@@ -2095,7 +2094,7 @@ namespace PTable
 			this.Command104.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command104.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command104.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command104.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command104.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command104.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command104.Location = new System.Drawing.Point(116, 427);
 			this.Command104.Name = "Command104";
@@ -2111,7 +2110,7 @@ namespace PTable
 			this.Command105.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command105.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command105.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command105.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command105.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command105.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command105.Location = new System.Drawing.Point(170, 427);
 			this.Command105.Name = "Command105";
@@ -2127,7 +2126,7 @@ namespace PTable
 			this.Command106.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command106.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command106.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command106.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command106.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command106.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command106.Location = new System.Drawing.Point(224, 427);
 			this.Command106.Name = "Command106";
@@ -2143,7 +2142,7 @@ namespace PTable
 			this.Command107.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command107.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command107.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command107.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command107.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command107.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command107.Location = new System.Drawing.Point(278, 427);
 			this.Command107.Name = "Command107";
@@ -2159,7 +2158,7 @@ namespace PTable
 			this.Command108.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command108.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command108.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command108.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command108.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command108.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command108.Location = new System.Drawing.Point(332, 427);
 			this.Command108.Name = "Command108";
@@ -2175,7 +2174,7 @@ namespace PTable
 			this.Command109.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command109.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command109.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command109.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command109.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command109.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command109.Location = new System.Drawing.Point(386, 427);
 			this.Command109.Name = "Command109";
@@ -2191,7 +2190,7 @@ namespace PTable
 			this.Command110.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command110.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command110.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command110.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command110.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command110.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command110.Location = new System.Drawing.Point(440, 427);
 			this.Command110.Name = "Command110";
@@ -2207,7 +2206,7 @@ namespace PTable
 			this.Command111.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command111.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command111.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command111.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command111.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command111.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command111.Location = new System.Drawing.Point(494, 427);
 			this.Command111.Name = "Command111";
@@ -2223,7 +2222,7 @@ namespace PTable
 			this.Command112.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command112.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command112.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command112.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command112.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command112.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command112.Location = new System.Drawing.Point(548, 427);
 			this.Command112.Name = "Command112";
@@ -2239,7 +2238,7 @@ namespace PTable
 			this.Command113.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command113.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command113.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command113.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command113.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command113.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command113.Location = new System.Drawing.Point(602, 427);
 			this.Command113.Name = "Command113";
@@ -2255,7 +2254,7 @@ namespace PTable
 			this.Command114.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command114.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command114.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command114.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command114.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command114.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command114.Location = new System.Drawing.Point(656, 427);
 			this.Command114.Name = "Command114";
@@ -2271,7 +2270,7 @@ namespace PTable
 			this.Command115.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command115.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command115.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command115.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command115.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command115.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command115.Location = new System.Drawing.Point(710, 427);
 			this.Command115.Name = "Command115";
@@ -2287,7 +2286,7 @@ namespace PTable
 			this.Command116.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command116.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command116.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command116.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command116.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command116.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command116.Location = new System.Drawing.Point(764, 427);
 			this.Command116.Name = "Command116";
@@ -2303,7 +2302,7 @@ namespace PTable
 			this.Command117.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command117.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command117.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command117.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command117.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command117.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command117.Location = new System.Drawing.Point(818, 427);
 			this.Command117.Name = "Command117";
@@ -2319,7 +2318,7 @@ namespace PTable
 			this.Command118.BackColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Command118.Cursor = System.Windows.Forms.Cursors.Default;
 			this.Command118.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
-			this.Command118.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Command118.Font = new System.Drawing.Font("Tahoma", 12.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Command118.ForeColor = System.Drawing.SystemColors.ControlText;
 			this.Command118.Location = new System.Drawing.Point(872, 427);
 			this.Command118.Name = "Command118";
@@ -2335,7 +2334,7 @@ namespace PTable
 			this.Label4.AutoSize = true;
 			this.Label4.BackColor = System.Drawing.Color.Transparent;
 			this.Label4.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label4.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label4.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label4.ForeColor = System.Drawing.Color.FromArgb(64, 64, 64);
 			this.Label4.Location = new System.Drawing.Point(533, 64);
 			this.Label4.Name = "Label4";
@@ -2349,7 +2348,7 @@ namespace PTable
 			this.Label5.AutoSize = true;
 			this.Label5.BackColor = System.Drawing.Color.Transparent;
 			this.Label5.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label5.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label5.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label5.ForeColor = System.Drawing.Color.FromArgb(64, 64, 64);
 			this.Label5.Location = new System.Drawing.Point(533, 83);
 			this.Label5.Name = "Label5";
@@ -2362,7 +2361,7 @@ namespace PTable
 			//
 			this.lblAtomic.BackColor = System.Drawing.Color.Transparent;
 			this.lblAtomic.Cursor = System.Windows.Forms.Cursors.Default;
-			this.lblAtomic.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.lblAtomic.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.lblAtomic.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.lblAtomic.Location = new System.Drawing.Point(440, 27);
 			this.lblAtomic.Name = "lblAtomic";
@@ -2375,7 +2374,7 @@ namespace PTable
 			//
 			this.lblOxidation.BackColor = System.Drawing.Color.Transparent;
 			this.lblOxidation.Cursor = System.Windows.Forms.Cursors.Default;
-			this.lblOxidation.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.lblOxidation.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.lblOxidation.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.lblOxidation.Location = new System.Drawing.Point(443, 46);
 			this.lblOxidation.Name = "lblOxidation";
@@ -2388,7 +2387,7 @@ namespace PTable
 			//
 			this.lblMelting.BackColor = System.Drawing.Color.Transparent;
 			this.lblMelting.Cursor = System.Windows.Forms.Cursors.Default;
-			this.lblMelting.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.lblMelting.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.lblMelting.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.lblMelting.Location = new System.Drawing.Point(443, 64);
 			this.lblMelting.Name = "lblMelting";
@@ -2401,7 +2400,7 @@ namespace PTable
 			//
 			this.lblBoiling.BackColor = System.Drawing.Color.Transparent;
 			this.lblBoiling.Cursor = System.Windows.Forms.Cursors.Default;
-			this.lblBoiling.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.lblBoiling.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.lblBoiling.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.lblBoiling.Location = new System.Drawing.Point(443, 83);
 			this.lblBoiling.Name = "lblBoiling";
@@ -2414,7 +2413,7 @@ namespace PTable
 			//
 			this.lblDensity.BackColor = System.Drawing.Color.Transparent;
 			this.lblDensity.Cursor = System.Windows.Forms.Cursors.Default;
-			this.lblDensity.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.lblDensity.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.lblDensity.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.lblDensity.Location = new System.Drawing.Point(443, 101);
 			this.lblDensity.Name = "lblDensity";
@@ -2427,7 +2426,7 @@ namespace PTable
 			//
 			this.lblElectro.BackColor = System.Drawing.Color.Transparent;
 			this.lblElectro.Cursor = System.Windows.Forms.Cursors.Default;
-			this.lblElectro.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.lblElectro.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.lblElectro.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.lblElectro.Location = new System.Drawing.Point(443, 120);
 			this.lblElectro.Name = "lblElectro";
@@ -2440,7 +2439,7 @@ namespace PTable
 			//
 			this.lblrad.BackColor = System.Drawing.Color.Transparent;
 			this.lblrad.Cursor = System.Windows.Forms.Cursors.Default;
-			this.lblrad.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.lblrad.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.lblrad.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.lblrad.Location = new System.Drawing.Point(443, 138);
 			this.lblrad.Name = "lblrad";
@@ -2454,7 +2453,7 @@ namespace PTable
 			this.Label2.AutoSize = true;
 			this.Label2.BackColor = System.Drawing.Color.Transparent;
 			this.Label2.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label2.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label2.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label2.ForeColor = System.Drawing.Color.FromArgb(64, 64, 64);
 			this.Label2.Location = new System.Drawing.Point(533, 27);
 			this.Label2.Name = "Label2";
@@ -2468,7 +2467,7 @@ namespace PTable
 			this.Label3.AutoSize = true;
 			this.Label3.BackColor = System.Drawing.Color.Transparent;
 			this.Label3.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label3.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label3.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label3.ForeColor = System.Drawing.Color.FromArgb(64, 64, 64);
 			this.Label3.Location = new System.Drawing.Point(533, 46);
 			this.Label3.Name = "Label3";
@@ -2482,7 +2481,7 @@ namespace PTable
 			this.Label6.AutoSize = true;
 			this.Label6.BackColor = System.Drawing.Color.Transparent;
 			this.Label6.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label6.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label6.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label6.ForeColor = System.Drawing.Color.FromArgb(64, 64, 64);
 			this.Label6.Location = new System.Drawing.Point(533, 101);
 			this.Label6.Name = "Label6";
@@ -2496,7 +2495,7 @@ namespace PTable
 			this.Label30.AutoSize = true;
 			this.Label30.BackColor = System.Drawing.Color.Transparent;
 			this.Label30.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label30.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label30.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label30.ForeColor = System.Drawing.Color.FromArgb(64, 64, 64);
 			this.Label30.Location = new System.Drawing.Point(533, 120);
 			this.Label30.Name = "Label30";
@@ -2510,7 +2509,7 @@ namespace PTable
 			this.Label8.AutoSize = true;
 			this.Label8.BackColor = System.Drawing.Color.Transparent;
 			this.Label8.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label8.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label8.Font = new System.Drawing.Font("Tahoma", 9.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label8.ForeColor = System.Drawing.Color.FromArgb(64, 64, 64);
 			this.Label8.Location = new System.Drawing.Point(533, 138);
 			this.Label8.Name = "Label8";
@@ -2524,7 +2523,7 @@ namespace PTable
 			this.lblkind.AutoSize = true;
 			this.lblkind.BackColor = System.Drawing.Color.Transparent;
 			this.lblkind.Cursor = System.Windows.Forms.Cursors.Default;
-			this.lblkind.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.lblkind.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.lblkind.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.lblkind.Location = new System.Drawing.Point(301, 47);
 			this.lblkind.Name = "lblkind";
@@ -2538,7 +2537,7 @@ namespace PTable
 			this.lblnum.AutoSize = true;
 			this.lblnum.BackColor = System.Drawing.Color.Transparent;
 			this.lblnum.Cursor = System.Windows.Forms.Cursors.Default;
-			this.lblnum.Font = new System.Drawing.Font("Tahoma", 48F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.lblnum.Font = new System.Drawing.Font("Tahoma", 48F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.lblnum.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.lblnum.Location = new System.Drawing.Point(130, -6);
 			this.lblnum.Name = "lblnum";
@@ -2552,7 +2551,7 @@ namespace PTable
 			this.lblname.AutoSize = true;
 			this.lblname.BackColor = System.Drawing.Color.Transparent;
 			this.lblname.Cursor = System.Windows.Forms.Cursors.Default;
-			this.lblname.Font = new System.Drawing.Font("Tahoma", 27.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.lblname.Font = new System.Drawing.Font("Tahoma", 27.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.lblname.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.lblname.ImageAlign = System.Drawing.ContentAlignment.BottomLeft;
 			this.lblname.Location = new System.Drawing.Point(130, 129);
@@ -2567,7 +2566,7 @@ namespace PTable
 			this.lblelement.AutoSize = true;
 			this.lblelement.BackColor = System.Drawing.Color.Transparent;
 			this.lblelement.Cursor = System.Windows.Forms.Cursors.Default;
-			this.lblelement.Font = new System.Drawing.Font("Tahoma", 48F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.lblelement.Font = new System.Drawing.Font("Tahoma", 48F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.lblelement.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.lblelement.Location = new System.Drawing.Point(130, 59);
 			this.lblelement.Name = "lblelement";
@@ -2580,7 +2579,7 @@ namespace PTable
 			//
 			this.Label24.BackColor = System.Drawing.Color.Transparent;
 			this.Label24.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label24.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label24.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label24.ForeColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			this.Label24.Location = new System.Drawing.Point(655, 99);
 			this.Label24.Name = "Label24";
@@ -2594,7 +2593,7 @@ namespace PTable
 			//
 			this.Label25.BackColor = System.Drawing.Color.Transparent;
 			this.Label25.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label25.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label25.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label25.ForeColor = System.Drawing.Color.Green;
 			this.Label25.Location = new System.Drawing.Point(710, 99);
 			this.Label25.Name = "Label25";
@@ -2608,7 +2607,7 @@ namespace PTable
 			//
 			this.Label26.BackColor = System.Drawing.Color.Transparent;
 			this.Label26.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label26.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label26.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label26.ForeColor = System.Drawing.Color.FromArgb(255, 192, 192);
 			this.Label26.Location = new System.Drawing.Point(765, 99);
 			this.Label26.Name = "Label26";
@@ -2622,7 +2621,7 @@ namespace PTable
 			//
 			this.Label27.BackColor = System.Drawing.Color.Transparent;
 			this.Label27.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label27.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label27.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label27.ForeColor = System.Drawing.Color.FromArgb(255, 224, 192);
 			this.Label27.Location = new System.Drawing.Point(820, 99);
 			this.Label27.Name = "Label27";
@@ -2636,7 +2635,7 @@ namespace PTable
 			//
 			this.Label28.BackColor = System.Drawing.Color.Transparent;
 			this.Label28.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label28.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label28.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label28.ForeColor = System.Drawing.Color.Gray;
 			this.Label28.Location = new System.Drawing.Point(875, 99);
 			this.Label28.Name = "Label28";
@@ -2650,7 +2649,7 @@ namespace PTable
 			//
 			this.Label38.BackColor = System.Drawing.Color.Transparent;
 			this.Label38.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label38.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label38.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label38.ForeColor = System.Drawing.Color.FromArgb(192, 255, 255);
 			this.Label38.Location = new System.Drawing.Point(665, 82);
 			this.Label38.Name = "Label38";
@@ -2663,7 +2662,7 @@ namespace PTable
 			//
 			this.Label39.BackColor = System.Drawing.Color.Transparent;
 			this.Label39.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label39.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label39.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label39.ForeColor = System.Drawing.Color.Green;
 			this.Label39.Location = new System.Drawing.Point(711, 83);
 			this.Label39.Name = "Label39";
@@ -2677,7 +2676,7 @@ namespace PTable
 			//
 			this.Label11.BackColor = System.Drawing.Color.Transparent;
 			this.Label11.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label11.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label11.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label11.ForeColor = System.Drawing.Color.FromArgb(255, 192, 192);
 			this.Label11.Location = new System.Drawing.Point(765, 81);
 			this.Label11.Name = "Label11";
@@ -2691,7 +2690,7 @@ namespace PTable
 			//
 			this.Label45.BackColor = System.Drawing.Color.Transparent;
 			this.Label45.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label45.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label45.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label45.ForeColor = System.Drawing.Color.FromArgb(255, 224, 192);
 			this.Label45.Location = new System.Drawing.Point(821, 90);
 			this.Label45.Name = "Label45";
@@ -2704,7 +2703,7 @@ namespace PTable
 			//
 			this.Label46.BackColor = System.Drawing.Color.Transparent;
 			this.Label46.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label46.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label46.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label46.ForeColor = System.Drawing.Color.FromArgb(128, 128, 128);
 			this.Label46.Location = new System.Drawing.Point(884, 90);
 			this.Label46.Name = "Label46";
@@ -2717,7 +2716,7 @@ namespace PTable
 			//
 			this.Label14.BackColor = System.Drawing.Color.Transparent;
 			this.Label14.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label14.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label14.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label14.ForeColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Label14.Location = new System.Drawing.Point(110, 190);
 			this.Label14.Name = "Label14";
@@ -2731,7 +2730,7 @@ namespace PTable
 			//
 			this.Label15.BackColor = System.Drawing.Color.Transparent;
 			this.Label15.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label15.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label15.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label15.ForeColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Label15.Location = new System.Drawing.Point(164, 190);
 			this.Label15.Name = "Label15";
@@ -2745,7 +2744,7 @@ namespace PTable
 			//
 			this.Label16.BackColor = System.Drawing.Color.Transparent;
 			this.Label16.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label16.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label16.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label16.ForeColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Label16.Location = new System.Drawing.Point(218, 190);
 			this.Label16.Name = "Label16";
@@ -2759,7 +2758,7 @@ namespace PTable
 			//
 			this.Label17.BackColor = System.Drawing.Color.Transparent;
 			this.Label17.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label17.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label17.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label17.ForeColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Label17.Location = new System.Drawing.Point(272, 190);
 			this.Label17.Name = "Label17";
@@ -2773,7 +2772,7 @@ namespace PTable
 			//
 			this.Label18.BackColor = System.Drawing.Color.Transparent;
 			this.Label18.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label18.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label18.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label18.ForeColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Label18.Location = new System.Drawing.Point(326, 190);
 			this.Label18.Name = "Label18";
@@ -2787,7 +2786,7 @@ namespace PTable
 			//
 			this.Label19.BackColor = System.Drawing.Color.Transparent;
 			this.Label19.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label19.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label19.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label19.ForeColor = System.Drawing.Color.Yellow;
 			this.Label19.Location = new System.Drawing.Point(381, 190);
 			this.Label19.Name = "Label19";
@@ -2801,7 +2800,7 @@ namespace PTable
 			//
 			this.Label20.BackColor = System.Drawing.Color.Transparent;
 			this.Label20.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label20.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label20.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label20.ForeColor = System.Drawing.Color.Yellow;
 			this.Label20.Location = new System.Drawing.Point(435, 190);
 			this.Label20.Name = "Label20";
@@ -2815,7 +2814,7 @@ namespace PTable
 			//
 			this.Label21.BackColor = System.Drawing.Color.Transparent;
 			this.Label21.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label21.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label21.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label21.ForeColor = System.Drawing.Color.Yellow;
 			this.Label21.Location = new System.Drawing.Point(489, 190);
 			this.Label21.Name = "Label21";
@@ -2829,7 +2828,7 @@ namespace PTable
 			//
 			this.Label22.BackColor = System.Drawing.Color.Transparent;
 			this.Label22.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label22.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label22.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label22.ForeColor = System.Drawing.Color.Yellow;
 			this.Label22.Location = new System.Drawing.Point(543, 190);
 			this.Label22.Name = "Label22";
@@ -2843,7 +2842,7 @@ namespace PTable
 			//
 			this.Label23.BackColor = System.Drawing.Color.Transparent;
 			this.Label23.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label23.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label23.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label23.ForeColor = System.Drawing.Color.Yellow;
 			this.Label23.Location = new System.Drawing.Point(597, 190);
 			this.Label23.Name = "Label23";
@@ -2858,7 +2857,7 @@ namespace PTable
 			this.Label7.AutoSize = true;
 			this.Label7.BackColor = System.Drawing.Color.Transparent;
 			this.Label7.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label7.Font = new System.Drawing.Font("Tahoma", 6.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label7.Font = new System.Drawing.Font("Tahoma", 6.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label7.ForeColor = System.Drawing.Color.FromArgb(128, 128, 255);
 			this.Label7.Location = new System.Drawing.Point(169, 181);
 			this.Label7.Name = "Label7";
@@ -2872,7 +2871,7 @@ namespace PTable
 			this.Label31.AutoSize = true;
 			this.Label31.BackColor = System.Drawing.Color.Transparent;
 			this.Label31.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label31.Font = new System.Drawing.Font("Tahoma", 6.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label31.Font = new System.Drawing.Font("Tahoma", 6.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label31.ForeColor = System.Drawing.Color.Yellow;
 			this.Label31.Location = new System.Drawing.Point(443, 181);
 			this.Label31.Name = "Label31";
@@ -2885,7 +2884,7 @@ namespace PTable
 			//
 			this.Label13.BackColor = System.Drawing.Color.Transparent;
 			this.Label13.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label13.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label13.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label13.ForeColor = System.Drawing.Color.FromArgb(0, 128, 128);
 			this.Label13.Location = new System.Drawing.Point(57, 100);
 			this.Label13.Name = "Label13";
@@ -2899,7 +2898,7 @@ namespace PTable
 			//
 			this.Label37.BackColor = System.Drawing.Color.Transparent;
 			this.Label37.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label37.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label37.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label37.ForeColor = System.Drawing.Color.FromArgb(0, 128, 128);
 			this.Label37.Location = new System.Drawing.Point(61, 71);
 			this.Label37.Name = "Label37";
@@ -2913,7 +2912,7 @@ namespace PTable
 			//
 			this.Label12.BackColor = System.Drawing.Color.Transparent;
 			this.Label12.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label12.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label12.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label12.ForeColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Label12.Location = new System.Drawing.Point(1, 54);
 			this.Label12.Name = "Label12";
@@ -2927,7 +2926,7 @@ namespace PTable
 			//
 			this.Label36.BackColor = System.Drawing.Color.Transparent;
 			this.Label36.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label36.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label36.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label36.ForeColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Label36.Location = new System.Drawing.Point(4, 39);
 			this.Label36.Name = "Label36";
@@ -2941,7 +2940,7 @@ namespace PTable
 			//
 			this.Label34.BackColor = System.Drawing.Color.Transparent;
 			this.Label34.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label34.Font = new System.Drawing.Font("Tahoma", 6.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label34.Font = new System.Drawing.Font("Tahoma", 6.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label34.ForeColor = System.Drawing.Color.FromArgb(255, 128, 0);
 			this.Label34.Location = new System.Drawing.Point(36, 391);
 			this.Label34.Name = "Label34";
@@ -2955,7 +2954,7 @@ namespace PTable
 			//
 			this.Label35.BackColor = System.Drawing.Color.Transparent;
 			this.Label35.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label35.Font = new System.Drawing.Font("Tahoma", 6.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label35.Font = new System.Drawing.Font("Tahoma", 6.75F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label35.ForeColor = System.Drawing.Color.FromArgb(0, 192, 192);
 			this.Label35.Location = new System.Drawing.Point(45, 438);
 			this.Label35.Name = "Label35";
@@ -2969,7 +2968,7 @@ namespace PTable
 			//
 			this.Label29.BackColor = System.Drawing.Color.Transparent;
 			this.Label29.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label29.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label29.Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label29.ForeColor = System.Drawing.Color.Red;
 			this.Label29.Location = new System.Drawing.Point(945, 54);
 			this.Label29.Name = "Label29";
@@ -2983,7 +2982,7 @@ namespace PTable
 			//
 			this.Label47.BackColor = System.Drawing.Color.Transparent;
 			this.Label47.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label47.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label47.Font = new System.Drawing.Font("Tahoma", 5.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label47.ForeColor = System.Drawing.Color.Red;
 			this.Label47.Location = new System.Drawing.Point(942, 39);
 			this.Label47.Name = "Label47";
@@ -3016,7 +3015,7 @@ namespace PTable
 			this.Label1.AutoSize = true;
 			this.Label1.BackColor = System.Drawing.Color.Transparent;
 			this.Label1.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Label1.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+			this.Label1.Font = new System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
 			this.Label1.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.Label1.Location = new System.Drawing.Point(860, 505);
 			this.Label1.Name = "Label1";
@@ -3219,7 +3218,7 @@ namespace PTable
 			this.Controls.Add(this.Label30);
 			this.Controls.Add(this.Label8);
 			this.Cursor = System.Windows.Forms.Cursors.Default;
-			this.Font = new System.Drawing.Font("Microsoft Sans Serif", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(178));
+			this.Font = new System.Drawing.Font("Microsoft Sans Serif", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(178)));
 			this.ForeColor = System.Drawing.SystemColors.ActiveBorder;
 			this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle;
 			this.Icon = (System.Drawing.Icon)resources.GetObject("$this.Icon");
