@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On 
 
 '------------------------------------------------------------------------
-'cStreamDump is a class that root only static methods
+'cStreamDump is a class that has only static methods
 '  
 ''' <summary>
 ''' Shared-only helper. Every method writes to the file number LogFile, so that file must be open

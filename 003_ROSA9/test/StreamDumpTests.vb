@@ -1,5 +1,5 @@
 ''' <summary>
-''' R1-R3: the three dumps written to a temp log, read back after the log is closed.
+''' The three dumps written to a temp log, read back after the log is closed.
 ''' </summary>
 Public Class StreamDumpTests
     Private Shared ReadOnly Ions() As String = Split("NH4 K Na Mg Ca Sr Ba CO3 HCO3 NO3 Cl F SO4 SiO2 B CO2 PO4 Fe")
